@@ -56,7 +56,7 @@ Public Class Lv1
         lxx = Len(file_name)
         lxx = lxx - 3
         Dim ffx As String
-        ffx = Left(file_name, lxx)
+        ffx = Strings.Left(file_name, lxx)
         ffx = ffx & "00X"
         ' An existing companion file decides the rows shown, and the count in a18 is ignored.
         If System.IO.File.Exists(ffx) Then
@@ -93,7 +93,7 @@ Public Class Lv1
         lxx = Len(file_name)
         lxx = lxx - 3
         Dim myf As String
-        myf = Left(file_name, lxx)
+        myf = Strings.Left(file_name, lxx)
         ' CreateText replaces the companion file at once. If a blank name is found, the file keeps
         ' only the rows written before it.
         Dim sr As IO.StreamWriter = IO.File.CreateText(myf & "00X")

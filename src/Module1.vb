@@ -85,4 +85,23 @@ Module Module1
         Return xxx
     End Function
 
+    ''' <summary>
+    ''' Update of an item list (C_Items, items_default): each row's Cost becomes quantity x rate
+    ''' rounded to 2 places, and fxy is rewritten with 20 fields a row, fields 7 to 20 being those
+    ''' kept in the row's Tag. Returns the total of the rounded costs.
+    ''' </summary>
+    Function save_items(ByVal lv As ListView) As Double
+        Dim total, cost As Double
+        Dim row As ListViewItem
+        Dim fw As IO.StreamWriter = IO.File.CreateText(fxy)
+        For Each row In lv.Items
+            cost = Math.Round(Val(row.SubItems(3).Text) * Val(row.SubItems(4).Text), 2)
+            row.SubItems(5).Text = cost.ToString
+            total = total + cost
+            fw.WriteLine(row.SubItems(1).Text & "," & row.Text & "," & row.SubItems(2).Text & "," & row.SubItems(3).Text & "," & row.SubItems(4).Text & "," & cost.ToString & "," & row.Tag)
+        Next
+        fw.Close()
+        Return total
+    End Function
+
 End Module

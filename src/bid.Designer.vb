@@ -243,7 +243,7 @@ Partial Class bid
         '
         'PictureBox1
         '
-        Me.PictureBox1.Image = My.Resources.Resources.MELLAZO
+        Me.PictureBox1.Image = My.Resources.Resources.YAA
         Me.PictureBox1.Location = New System.Drawing.Point(433, 463)
         Me.PictureBox1.Name = "PictureBox1"
         Me.PictureBox1.Size = New System.Drawing.Size(300, 56)
