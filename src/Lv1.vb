@@ -94,30 +94,29 @@ Public Class Lv1
         lxx = lxx - 3
         Dim myf As String
         myf = Strings.Left(file_name, lxx)
-        ' CreateText replaces the companion file at once. If a blank name is found, the file keeps
-        ' only the rows written before it.
-        Dim sr As IO.StreamWriter = IO.File.CreateText(myf & "00X")
         Dim filetxt2 As String
         r = ListView1.Items.Count
         Dim k As Integer
+        ' Every name is checked before CreateText replaces the companion file, so a blank name
+        ' leaves the file as it was.
+        For k = 0 To r - 1
+            ' Selecting row k makes it SelectedItems(0). The blank row stays selected.
+            ListView1.Items(k).Selected = True
+            If ListView1.SelectedItems(0).SubItems(1).Text = "" Then
+                MsgBox("Please Enter Name of Bidder.")
+                ListView1.Focus()
+                ' Clearing t1 fires t1_TextChanged, which writes "" into the selected row.
+                ' That row is already blank.
+                t1.Text = ""
+                Exit Sub
+            End If
+        Next
+        Dim sr As IO.StreamWriter = IO.File.CreateText(myf & "00X")
         If r > 0 Then
             For k = 0 To r - 1
 
-                ' Selecting row k makes it SelectedItems(0). After the loop, the last row stays
-                ' selected.
+                ' After the loop, the last row stays selected.
                 ListView1.Items(k).Selected = True
-
-                If ListView1.SelectedItems(0).SubItems(1).Text = "" Then
-                    MsgBox("Please Enter Name of Bidder.")
-                    ListView1.Focus()
-                    sr.Close()
-                    sr = Nothing
-                    ' Clearing t1 fires t1_TextChanged, which writes "" into the selected row.
-                    ' That row is already blank.
-                    t1.Text = ""
-                    Exit Sub
-                End If
-
 
                 ' Each line is written as "number,name", numbered from 1, which is the same shape
                 ' Lv1_Load reads back into a1 and a2.
@@ -131,7 +130,7 @@ Public Class Lv1
         MsgBox("File Creation / Editing is Over.", , "Bid Ana")
         Me.Close()
         Me.Dispose()
-        projectedit.Dispose()
+        projectedit.Close()
     End Sub
 
     ''' <summary>
@@ -309,4 +308,15 @@ Public Class Lv1
         Me.Visible = False
         projectedit.Visible = True
     End Sub
+    Private Sub printx_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles printx.Click
+        X1 = 45 : X2 = 185
+        pn = 1
+        itm = 0
+        print_doc(PrintDialog1, PrintDocument1)
+    End Sub
+
+    Private Sub PrintDocument1_PrintPage(ByVal sender As System.Object, ByVal e As System.Drawing.Printing.PrintPageEventArgs) Handles PrintDocument1.PrintPage
+        print_page(e, New String() {lb1.Text, fname.Text, fdate.Text}, ListView1, New String() {}, New Integer() {X1, X2}, itm, pn)
+    End Sub
+
 End Class

@@ -104,4 +104,63 @@ Module Module1
         Return total
     End Function
 
+    ''' <summary>
+    ''' Shows the print dialog for doc and prints when it answers OK, as projectedit.printy_Click does.
+    ''' </summary>
+    Sub print_doc(ByVal dlg As PrintDialog, ByVal doc As Printing.PrintDocument)
+        dlg.Document = doc
+        If dlg.ShowDialog() = DialogResult.OK Then doc.Print()
+    End Sub
+
+    ''' <summary>
+    ''' One page of a printout in the shape of sections.PrintDoument1_PrintPage: from Y = 100 the
+    ''' heading lines (the first large), the column headings of lv in bold, then the rows of lv
+    ''' and the foot lines from itm on, each cell at its X, and "Page No. : pn" at the foot of the
+    ''' page. itm and pn carry over to the next page, which starts again with the headings.
+    ''' Positions are in points, as Mono draws a printer page whatever its PageUnit says; the
+    ''' paper size in hundredths of an inch is turned into points for the foot.
+    ''' </summary>
+    Sub print_page(ByVal e As Printing.PrintPageEventArgs, ByVal heads() As String, ByVal lv As ListView, ByVal foot() As String, ByVal X() As Integer, ByRef itm As Integer, ByRef pn As Integer)
+        Dim tableFont As New Font("Arial", 8)
+        Dim Font2 As New Font("Arial", 8, FontStyle.Bold)
+        Dim Font3 As New Font("Arial", 10)
+        Dim Y As Single = 100
+        Dim k, nrows As Integer
+        e.Graphics.PageUnit = GraphicsUnit.Point
+        For k = 0 To heads.Length - 1
+            If k = 0 Then
+                e.Graphics.DrawString(heads(k), New Font("Times New Roman", 16), Brushes.Black, X(0), Y)
+                Y = Y + 50
+            Else
+                e.Graphics.DrawString(heads(k), Font3, Brushes.Black, X(0), Y)
+                Y = Y + 40
+            End If
+        Next
+        nrows = foot.Length
+        If lv IsNot Nothing Then
+            nrows = nrows + lv.Items.Count
+            For k = 0 To lv.Columns.Count - 1
+                e.Graphics.DrawString(lv.Columns(k).Text, Font2, Brushes.Black, X(k), Y)
+            Next
+            Y = Y + 40
+        End If
+        Dim bottom As Single = (e.PageSettings.PaperSize.Height - e.PageSettings.Margins.Bottom) * 0.72
+        Do While itm < nrows
+            If itm < nrows - foot.Length Then
+                For k = 0 To lv.Columns.Count - 1
+                    e.Graphics.DrawString(lv.Items(itm).SubItems(k).Text, tableFont, Brushes.Black, X(k), Y)
+                Next
+            Else
+                e.Graphics.DrawString(foot(itm - nrows + foot.Length), tableFont, Brushes.Black, X(0), Y)
+            End If
+            Y = Y + tableFont.Height + 5
+            itm = itm + 1
+            ' As in sections, a page breaks once Y passes 0.9 of the foot.
+            If Y > 0.9 * bottom Then Exit Do
+        Loop
+        e.Graphics.DrawString("Page No. : " & pn.ToString, Font3, Brushes.Black, X(0), bottom)
+        pn = pn + 1
+        e.HasMorePages = itm < nrows
+    End Sub
+
 End Module

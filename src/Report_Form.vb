@@ -3,6 +3,7 @@ Imports System.Drawing.Printing
 Public Class Report_Form
     Public X1, YX, pn, itx As Integer
     Public pg As String
+    Dim itm As Integer
     Private Sub Report_Form_Load(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles MyBase.Load
         ' On empty axb the form still opens, showing only the warning and an empty text box.
         If axb = "" Then
@@ -18,6 +19,25 @@ Public Class Report_Form
     Private Sub exitx_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles exitx.Click
         Me.Close()
         Me.Dispose()
+    End Sub
+
+    Private Sub printz_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles printz.Click
+        If itx <> 1 Then Exit Sub
+        X1 = 45
+        pn = 1
+        itm = 0
+        print_doc(PrintDialogz, PrintDocumentz)
+    End Sub
+
+    ''' <summary>
+    ''' The report text carries its own title, file name and date, so the pages hold only its lines.
+    ''' </summary>
+    Private Sub PrintDocumentz_PrintPage(ByVal sender As System.Object, ByVal e As PrintPageEventArgs) Handles PrintDocumentz.PrintPage
+        print_page(e, New String() {}, Nothing, tb1.Lines, New Integer() {X1}, itm, pn)
+    End Sub
+
+    Private Sub copyx_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles copyx.Click
+        If itx = 1 Then Clipboard.SetText(tb1.Text)
     End Sub
 
     Private Sub tb1_ContextMenuChanged(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles tb1.ContextMenuChanged

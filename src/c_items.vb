@@ -299,6 +299,8 @@ Public Class C_Items
             ' The Cost column shows field 5 as stored in the file, not the product computed below.
             ' The two can differ until the file is recalculated.
             Litem.SubItems.Add(a6)
+            ' Fields 7 to 20 ride along in the row's Tag, for Update to write back.
+            Litem.Tag = String.Join(",", Data, 6, 14)
             ccc = Val(a4) * Val(a5)
             ' Each row's cost is rounded before it is added, so the total is a sum of rounded
             ' values. For example, quantity "12.5" and rate "40.333" give 504.1625, which adds
@@ -332,6 +334,10 @@ Public Class C_Items
             ListView1.EnsureVisible(0)
             Litem = Nothing
         End If
+    End Sub
+
+    Private Sub updaterec_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles updaterec.Click
+        t6.Text = Math.Round(save_items(ListView1), 2).ToString
     End Sub
 
     Private Sub helpme_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles helpme.Click
@@ -386,5 +392,16 @@ Public Class C_Items
         If (ListView1.SelectedItems.Count > 0) Then ListView1.SelectedItems(0).SubItems(2).Text = t3.Text
     End Sub
 
+
+    Private Sub printx_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles printx.Click
+        X1 = 45 : X2 = 85 : X3 = 300 : X4 = 345 : X5 = 400 : X6 = 460
+        pn = 1
+        itm = 0
+        print_doc(PrintDialog1, PrintDocument1)
+    End Sub
+
+    Private Sub PrintDocument1_PrintPage(ByVal sender As System.Object, ByVal e As System.Drawing.Printing.PrintPageEventArgs) Handles PrintDocument1.PrintPage
+        print_page(e, New String() {lb1.Text, fname.Text, fdate.Text, fsec.Text & "    " & fbid.Text}, ListView1, New String() {"", Label6.Text & " " & t6.Text}, New Integer() {X1, X2, X3, X4, X5, X6}, itm, pn)
+    End Sub
 
 End Class

@@ -343,6 +343,17 @@ Public Class change_cost
         MsgBox(ax1 + ax2 + ax3 + ax4, , "Please Note:")
         ListView1.Focus()
     End Sub
+    Private Sub printx_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles printx.Click
+        X1 = 45 : X2 = 100 : X3 = 300 : X4 = 360 : X5 = 445
+        pn = 1
+        itm = 0
+        print_doc(PrintDialog1, PrintDocument1)
+    End Sub
+
+    Private Sub PrintDocument1_PrintPage(ByVal sender As System.Object, ByVal e As System.Drawing.Printing.PrintPageEventArgs) Handles PrintDocument1.PrintPage
+        print_page(e, New String() {lb1.Text, fname.Text, fdate.Text, Label1.Text, Label2.Text}, ListView1, New String() {""}.Concat(t1.Lines).ToArray(), New Integer() {X1, X2, X3, X4, X5}, itm, pn)
+    End Sub
+
     Public Class ListViewColumnSorter
         Implements IComparer
         ''' <summary>

@@ -221,4 +221,15 @@ Public Class items_default
         If (ListView1.SelectedItems.Count > 0) Then ListView1.SelectedItems(0).SubItems(4).Text = t5.Text
     End Sub
 
+    Private Sub printx_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles printx.Click
+        X1 = 45 : X2 = 85 : X3 = 300 : X4 = 345 : X5 = 400 : X6 = 460
+        pn = 1
+        itm = 0
+        print_doc(PrintDialog1, PrintDocument1)
+    End Sub
+
+    Private Sub PrintDocument1_PrintPage(ByVal sender As System.Object, ByVal e As System.Drawing.Printing.PrintPageEventArgs) Handles PrintDocument1.PrintPage
+        print_page(e, New String() {lb1.Text, fname.Text, fdate.Text, fsec.Text}, ListView1, New String() {"", Label6.Text & " " & t6.Text}, New Integer() {X1, X2, X3, X4, X5, X6}, itm, pn)
+    End Sub
+
 End Class

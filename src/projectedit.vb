@@ -55,7 +55,7 @@ Public Class projectedit
     End Sub
 
 
-    Private Sub a8_Validating(ByVal sender As Object, ByVal e As System.ComponentModel.CancelEventArgs)
+    Private Sub a8_Validating(ByVal sender As Object, ByVal e As System.ComponentModel.CancelEventArgs) Handles a8.Validating
         Dim rec_a8 As Integer
 
         If a8.Text = "" Then
@@ -72,7 +72,7 @@ Public Class projectedit
 
     End Sub
 
-    Private Sub a11_Validating(ByVal sender As Object, ByVal e As System.ComponentModel.CancelEventArgs)
+    Private Sub a11_Validating(ByVal sender As Object, ByVal e As System.ComponentModel.CancelEventArgs) Handles a11.Validating
         Dim rec_a11 As Integer
 
         If a11.Text = "" Then

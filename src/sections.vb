@@ -319,6 +319,19 @@ Public Class sections
         ListView1.Focus()
     End Sub
 
+    Private Sub addrec_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles addrec.Click
+        ' The new row is selected first, so the cleared boxes write into it as the user types.
+        Litem = ListView1.Items.Add("")
+        Litem.SubItems.Add("")
+        Litem.Selected = True
+        t1.Text = ""
+        t2.Text = ""
+        r = ListView1.Items.Count()
+        ListView1.EnsureVisible(r - 1)
+        gp1.Text = " Edit Record No. : " & LTrim(r.ToString) & " "
+        t1.Focus()
+    End Sub
+
     Private Sub helpme_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles helpme.Click
         Dim msg1 As String, msg2 As String, msg3 As String, msg4 As String, msg5 As String
         Dim msg6 As String, msg7 As String, msg8 As String, msg9 As String
@@ -335,11 +348,21 @@ Public Class sections
         ListView1.Focus()
     End Sub
 
+    Private Sub printx_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles printx.Click
+        X1 = 45 : X2 = 145
+        pn = 1
+        itm = 0
+        print_doc(PrintDialog1, PrintDocument1)
+    End Sub
+
     Private Sub PrintDoument1_PrintPage(ByVal sender As System.Object, _
     ByVal e As System.Drawing.Printing.PrintPageEventArgs) Handles PrintDocument1.PrintPage
         ' itm and pn are fields, so the row position and page number carry from one PrintPage call
         ' to the next. They are not reset here.
         Y = 100
+        ' Mono draws a printer page in points whatever PageUnit says, so the page is laid out in
+        ' points, and the paper size (hundredths of an inch) is turned into points below.
+        e.Graphics.PageUnit = GraphicsUnit.Point
         e.Graphics.DrawString("ADD / EDIT / DELETE SECTIONS :", _
         New Font("Times New Roman", 16), Brushes.Black, X1, Y)
         Dim a As String, b As String, C As String
@@ -371,12 +394,12 @@ Public Class sections
             Y = Y + tableFont.Height + 5
             With PrintDocument1.DefaultPageSettings
                 ' PaperSize and Margins are in hundredths of an inch. Example: a height of 1100
-                ' and a bottom margin of 100 break once Y passes 0.9 × 1000 = 900.
-                If Y > 0.9 * (.PaperSize.Height - .Margins.Bottom) Then
-                    Y = PrintDocument1. _
+                ' and a bottom margin of 100 break once Y passes 0.9 × 720 = 648 points.
+                If Y > 0.9 * (.PaperSize.Height - .Margins.Bottom) * 0.72 Then
+                    Y = (PrintDocument1. _
                        DefaultPageSettings. _
                        PaperSize.Height - PrintDocument1. _
-                       DefaultPageSettings.Margins.Bottom
+                       DefaultPageSettings.Margins.Bottom) * 0.72
                     C = "Page No. : " & pn.ToString
                     e.Graphics.DrawString(C, _
                     New Font("Arial", 10), Brushes.Black, X1, Y)
@@ -391,8 +414,8 @@ Public Class sections
             itm = itm + 1
         End While
         C = "Page No. : " & pn.ToString
-        Y = PrintDocument1.DefaultPageSettings.PaperSize.Height _
-         - PrintDocument1.DefaultPageSettings.Margins.Bottom
+        Y = (PrintDocument1.DefaultPageSettings.PaperSize.Height _
+         - PrintDocument1.DefaultPageSettings.Margins.Bottom) * 0.72
         e.Graphics.DrawString(C, _
         New Font("Arial", 10), Brushes.Black, X1, Y)
         e.HasMorePages = False

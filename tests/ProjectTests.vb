@@ -1,0 +1,64 @@
+Public Class ProjectTests
+
+    <Fact>
+    Public Sub ProjectFormShowsTheBidLineAndNextPageWritesItBack()
+        Dim stem As String = Example.Open()
+        Dim f As bid_ana.projectedit = Forms.projectedit
+        f.Show()
+        Assert.Equal("City Development Authority", f.a1.Text)
+        Assert.Equal(New Date(2027, 12, 31), f.a10.Value.Date)
+        Assert.Equal("3", f.a18.Text)
+        f.a8.Text = "25000"
+        Assert.Equal("240", f.a12.Text)
+        Dim names As Integer = 0
+        Assert.Equal(1, Modals.CloseEach(Sub() f.next_page.PerformClick(), Sub(lv) names = CType(lv, bid_ana.Lv1).ListView1.Items.Count))
+        Assert.Equal(3, names)
+        Assert.StartsWith("City Development Authority,Residential Block A,Civil Works,Plumbing,Electrical Works,PRJ-101,BLK-A,25000,3/1/2027,12/31/2027,6000000,240,A. Khan,Project Manager,Habib Consultants,S. Ahmed,%%%%,3,***,", File.ReadAllText(stem & "bid"))
+        f.Close()
+    End Sub
+
+    <Fact>
+    Public Sub BlankOrZeroAreaIsRefused()
+        Example.Open()
+        Dim f As bid_ana.projectedit = Forms.projectedit
+        f.Show()
+        f.a8.Focus()
+        f.a8.Text = ""
+        Assert.Equal(1, Modals.CloseEach(Sub() f.a11.Focus()))
+        Assert.Same(f.a8, f.ActiveControl)
+        f.a8.Text = "0"
+        Assert.Equal(1, Modals.CloseEach(Sub() f.a11.Focus()))
+        Assert.Same(f.a8, f.ActiveControl)
+        f.a8.Text = "20000"
+        Assert.Equal(0, Modals.CloseEach(Sub() f.a11.Focus()))
+        Assert.Same(f.a11, f.ActiveControl)
+        f.Close()
+    End Sub
+
+    <Fact>
+    Public Sub BidderNamesOkWritesTheBidderList()
+        Dim stem As String = Example.Open()
+        Dim f As bid_ana.Lv1 = Forms.Lv1
+        f.Show()
+        Assert.Equal(3, f.ListView1.Items.Count)
+        Assert.Equal("Alpha Builders", f.t1.Text)
+        f.next_rec.PerformClick()
+        f.t1.Text = "Beta Builders"
+        Assert.Equal(1, Modals.CloseEach(Sub() f.ok.PerformClick()))
+        Assert.Equal({"1,Alpha Builders", "2,Beta Builders", "3,Gamma Contractors"}, File.ReadAllLines(stem & "00X"))
+    End Sub
+
+    <Fact>
+    Public Sub BlankBidderNameLeavesTheBidderListAsItWas()
+        Dim stem As String = Example.Open()
+        Dim before As String = File.ReadAllText(stem & "00X")
+        Dim f As bid_ana.Lv1 = Forms.Lv1
+        f.Show()
+        f.next_rec.PerformClick()
+        f.t1.Text = ""
+        Assert.Equal(1, Modals.CloseEach(Sub() f.ok.PerformClick()))
+        f.Close()
+        Assert.Equal(before, File.ReadAllText(stem & "00X"))
+    End Sub
+
+End Class
