@@ -1,5 +1,3 @@
-Imports System.Drawing.Printing
-
 ''' <summary>
 ''' Standard (default) items of the section in fxy, the client's twin of C_Items: item no., item,
 ''' unit, quantity and rate are all editable. Update saves fxy and carries the rows into every
@@ -11,11 +9,7 @@ Public Class items_default
     Dim copys As String
     Dim r, xxx As Integer
     Dim Litem As New ListViewItem
-    Dim tableFont As Drawing.Font
-    Dim Font2 As Font
-
-    Dim X1, X2, X3, X4, X5, X6, X7, X8, X9, X10, X11, X12, X13, X14, Y As Integer
-    Dim pn, itm As Integer
+    Dim X1, X2, X3, X4, X5, X6, pn, itm As Integer
 
     Private Sub items_default_Load(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles MyBase.Load
         Invalidate()
