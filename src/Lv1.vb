@@ -303,9 +303,9 @@ Public Class Lv1
     End Sub
 
     Private Sub Button1_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Button1.Click
-        ' The form is hidden rather than closed, so its rows and edits survive while projectedit
-        ' is shown.
-        Me.Visible = False
+        ' Ending this dialog gives the input back to projectedit. Its Next Page shows this form
+        ' again, and Load reads the rows back from the companion file.
+        Me.DialogResult = DialogResult.Cancel
         projectedit.Visible = True
     End Sub
     Private Sub printx_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles printx.Click

@@ -114,11 +114,11 @@ Module Module1
 
     ''' <summary>
     ''' One page of a printout in the shape of sections.PrintDoument1_PrintPage: from Y = 100 the
-    ''' heading lines (the first large), the column headings of lv in bold, then the rows of lv
-    ''' and the foot lines from itm on, each cell at its X, and "Page No. : pn" at the foot of the
-    ''' page. itm and pn carry over to the next page, which starts again with the headings.
+    ''' heading lines (the first large), wrapped at the right margin, the column headings of lv in
+    ''' bold, then the rows of lv and the foot lines from itm on, each cell at its X, and
+    ''' "Page No. : pn" at the foot of the page. A column hidden on screen (width 0) is left out. itm and pn carry over to the next page, which starts again with the headings.
     ''' Positions are in points, as Mono draws a printer page whatever its PageUnit says; the
-    ''' paper size in hundredths of an inch is turned into points for the foot.
+    ''' paper size in hundredths of an inch is turned into points for the margins.
     ''' </summary>
     Sub print_page(ByVal e As Printing.PrintPageEventArgs, ByVal heads() As String, ByVal lv As ListView, ByVal foot() As String, ByVal X() As Integer, ByRef itm As Integer, ByRef pn As Integer)
         Dim tableFont As New Font("Arial", 8)
@@ -127,12 +127,13 @@ Module Module1
         Dim Y As Single = 100
         Dim k, nrows As Integer
         e.Graphics.PageUnit = GraphicsUnit.Point
+        Dim right As Single = (e.PageSettings.PaperSize.Width - e.PageSettings.Margins.Right) * 0.72
         For k = 0 To heads.Length - 1
             If k = 0 Then
-                e.Graphics.DrawString(heads(k), New Font("Times New Roman", 16), Brushes.Black, X(0), Y)
+                e.Graphics.DrawString(heads(k), New Font("Times New Roman", 16), Brushes.Black, New RectangleF(X(0), Y, right - X(0), 50))
                 Y = Y + 50
             Else
-                e.Graphics.DrawString(heads(k), Font3, Brushes.Black, X(0), Y)
+                e.Graphics.DrawString(heads(k), Font3, Brushes.Black, New RectangleF(X(0), Y, right - X(0), 40))
                 Y = Y + 40
             End If
         Next
@@ -140,7 +141,7 @@ Module Module1
         If lv IsNot Nothing Then
             nrows = nrows + lv.Items.Count
             For k = 0 To lv.Columns.Count - 1
-                e.Graphics.DrawString(lv.Columns(k).Text, Font2, Brushes.Black, X(k), Y)
+                If lv.Columns(k).Width > 0 Then e.Graphics.DrawString(lv.Columns(k).Text, Font2, Brushes.Black, X(k), Y)
             Next
             Y = Y + 40
         End If
@@ -148,7 +149,7 @@ Module Module1
         Do While itm < nrows
             If itm < nrows - foot.Length Then
                 For k = 0 To lv.Columns.Count - 1
-                    e.Graphics.DrawString(lv.Items(itm).SubItems(k).Text, tableFont, Brushes.Black, X(k), Y)
+                    If lv.Columns(k).Width > 0 Then e.Graphics.DrawString(lv.Items(itm).SubItems(k).Text, tableFont, Brushes.Black, X(k), Y)
                 Next
             Else
                 e.Graphics.DrawString(foot(itm - nrows + foot.Length), tableFont, Brushes.Black, X(0), Y)

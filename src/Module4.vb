@@ -194,7 +194,9 @@ Module Module4
                 tcb = 0
                 If Not System.IO.File.Exists(fxz) Then
                     MsgBox("The source file does not exist!", MsgBoxStyle.Exclamation, fxz)
-                    ' Leaving here returns with axb holding only the lines built so far.
+                    ' Leaving here returns with axb holding only the lines built so far. s1 is
+                    ' cleared, as at the end, so the next run starts from zero totals.
+                    Erase s1
                     Exit Sub
                 End If
 

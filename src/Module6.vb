@@ -189,11 +189,12 @@ Module Module6
                 fxz = ax & a1 & k1
                 tcb = 0
                 ' A missing bidder file stops the whole report. Closing sw keeps the rows already
-                ' written in tempx.txt.
+                ' written in tempx.txt; s1 is cleared as at the end, so a re-run starts from zeros.
                 If System.IO.File.Exists(fxz) = False Then
                     MsgBox("The source file does not exist!", MsgBoxStyle.Exclamation, fxz)
                     sw.Close()
                     sw.Dispose()
+                    s1 = Nothing
                     Exit Sub
                 End If
                 parser2 = My.Computer.FileSystem.OpenTextFieldParser(fxz)

@@ -37,6 +37,7 @@ Module Module7
         p6 = ""
         If System.IO.File.Exists(file_nameZ) = False Then
             MsgBox("The source file does not exist!", MsgBoxStyle.Exclamation, file_nameZ)
+            axb = ""
             Exit Sub
         End If
 

@@ -6,13 +6,13 @@ Public Class Report_Form
     Dim itm As Integer
     Private Sub Report_Form_Load(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles MyBase.Load
         ' On empty axb the form still opens, showing only the warning and an empty text box.
+        tb1.Clear()
         If axb = "" Then
             MsgBox("Noting to Report.", MsgBoxStyle.OkOnly, "Bid Ana")
             Exit Sub
         End If
         ' itx is set to 1 only when there is report text.
         itx = 1
-        tb1.Clear()
         tb1.Text = axb
     End Sub
 

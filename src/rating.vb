@@ -37,10 +37,11 @@ Public Class rating
         ' The suffix comes from counter, so each bid reads its own file next to the main one.
         fxz = ax & "._" & Trim(counter.ToString)
 
+        ' Each early exit leaves through the Exit button once the form is shown: disposing the form
+        ' inside Load would make ShowDialog throw, and Exit shows the bidder list again.
         If File.Exists(fxz) = False Then
             MsgBox("File not Found" & fxz)
-            Me.Close()
-            Me.Dispose()
+            Me.BeginInvoke(New EventHandler(AddressOf exitx_Click), Me, EventArgs.Empty)
             Exit Sub
         End If
 
@@ -51,8 +52,7 @@ Public Class rating
         ' An empty file counts as having no record. The form closes before any field is filled.
         If dy <= 0 Then
             MsgBox("No Records Found in File " & fxz, MsgBoxStyle.OkOnly, "File Error")
-            Me.Close()
-            Me.Dispose()
+            Me.BeginInvoke(New EventHandler(AddressOf exitx_Click), Me, EventArgs.Empty)
 
             Exit Sub
         End If

@@ -25,11 +25,11 @@ Public Class settings_default
         Dim len1 As Single
         f = ax & "st1"
         ' Only st1 has its existence checked. If it is missing, the form closes before st2 or st3
-        ' are read.
+        ' are read. Each early exit leaves through the Exit button once the form is shown, because
+        ' disposing the form inside Load would make ShowDialog throw.
         If System.IO.File.Exists(f) = False Then
             MsgBox("File not Found" & f)
-            Me.Close()
-            Me.Dispose()
+            Me.BeginInvoke(New EventHandler(AddressOf exitx_Click), Me, EventArgs.Empty)
             Exit Sub
         End If
 
@@ -37,8 +37,7 @@ Public Class settings_default
         len1 = file.Length
         If len1 <= 0 Then
             MsgBox("No Records Found in File " & f, , "File Error")
-            Me.Close()
-            Me.Dispose()
+            Me.BeginInvoke(New EventHandler(AddressOf exitx_Click), Me, EventArgs.Empty)
             Exit Sub
         End If
 
@@ -73,8 +72,7 @@ Public Class settings_default
         len1 = file.Length
         If len1 <= 0 Then
             MsgBox("No Records Found in File " & f, , "File Error")
-            Me.Close()
-            Me.Dispose()
+            Me.BeginInvoke(New EventHandler(AddressOf exitx_Click), Me, EventArgs.Empty)
             Exit Sub
         End If
         ' i must follow the Add order, because SetItemChecked takes the index of the item just
@@ -108,8 +106,7 @@ Public Class settings_default
         len1 = file.Length
         If len1 <= 0 Then
             MsgBox("No Records Found in File " & f, , "File Error")
-            Me.Close()
-            Me.Dispose()
+            Me.BeginInvoke(New EventHandler(AddressOf exitx_Click), Me, EventArgs.Empty)
             Exit Sub
         End If
         parser = My.Computer.FileSystem.OpenTextFieldParser(f)

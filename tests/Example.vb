@@ -39,13 +39,13 @@ End Module
 ''' one, after handing it to seen. Returns how many were closed. No test waits for a click.
 ''' </summary>
 Module Modals
-    Function CloseEach(ByVal action As Action, Optional ByVal seen As Action(Of Form) = Nothing) As Integer
+    Function CloseEach(ByVal action As Action, Optional ByVal seen As Action(Of Form) = Nothing, Optional ByVal boxesOnly As Boolean = False) As Integer
         Dim closed As Integer = 0
         Dim failure As Exception = Nothing
         Dim t As New Timer With {.Interval = 100}
         AddHandler t.Tick, Sub()
                                For Each f As Form In Application.OpenForms.Cast(Of Form).ToList()
-                                   If f.Modal Then
+                                   If f.Modal AndAlso Not (boxesOnly AndAlso f.GetType().Assembly Is GetType(bid_ana.bid).Assembly) Then
                                        closed = closed + 1
                                        Try
                                            If seen IsNot Nothing Then seen(f)

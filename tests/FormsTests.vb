@@ -15,6 +15,45 @@ Public Class FormsTests
     End Sub
 
     <Fact>
+    Public Sub SettingsLeaveAfterAFileErrorAndOpenAgainAfresh()
+        Dim stem As String = Example.Open()
+        Dim main As bid_ana.bid = Forms.bid
+        main.Show()
+        For Each ext As String In {"st1", "st3"}
+            Dim kept As String = File.ReadAllText(stem & ext)
+            File.WriteAllText(stem & ext, "")
+            Dim title As String = Nothing
+            Assert.Equal(1, Modals.CloseEach(Sub() Forms.settings_default.ShowDialog(), Sub(f) title = f.Text, True))
+            Assert.Equal("File Error", title)
+            Assert.True(main.Enabled)
+            File.WriteAllText(stem & ext, kept)
+            Dim sections As Integer = 0
+            Modals.CloseEach(Sub() Forms.settings_default.ShowDialog(), Sub(f) sections = CType(f, bid_ana.settings_default).t6.Items.Count)
+            Assert.Equal(3, sections)
+            Forms.settings_default.Dispose()
+        Next
+        main.Dispose()
+    End Sub
+
+    <Fact>
+    Public Sub RatingOfABidderWithoutRecordsGivesTheBidderListBack()
+        Dim stem As String = Example.Open()
+        File.WriteAllText(stem & "_1", "")
+        report_counter = 2
+        Dim menu As bid_ana.R_Menu_Item = Forms.R_Menu_Item
+        menu.Show()
+        Dim title As String = Nothing
+        Assert.Equal(1, Modals.CloseEach(Sub() Example.Raise(menu.List1, "OnDoubleClick", EventArgs.Empty), Sub(f) title = f.Text, True))
+        Assert.Equal("File Error", title)
+        Assert.True(menu.Visible)
+        menu.List1.SelectedIndex = 1
+        Dim shown As String = Nothing
+        Assert.Equal(1, Modals.DoubleClick(menu.List1, Sub(f) shown = CType(f, bid_ana.rating).bidder.Text))
+        menu.Close()
+        Assert.Equal("Bidder : 2 : Beta Constructions", shown)
+    End Sub
+
+    <Fact>
     Public Sub RatingShowsTheChosenBiddersValues()
         Example.Open()
         report_counter = 2

@@ -58,6 +58,19 @@ Public Class PrintTests
     End Sub
 
     <Fact>
+    Public Sub WideHeadingPrintsWholeAndHiddenColumnIsLeftOut()
+        Example.Open()
+        report_bidder_A()
+        Dim f As bid_ana.change_cost = Forms.change_cost
+        f.Show()
+        Dim text As String = PrintedText(f.printx)
+        f.Close()
+        Assert.Matches("INCREASE / DECREASE IN SECTIONAL COSTS\s+AS PER SETTINGS", text)
+        Assert.Contains("Beta Constructions", text)
+        Assert.DoesNotContain("Remark", text)
+    End Sub
+
+    <Fact>
     Public Sub CopyTextPutsTheReportOnTheClipboard()
         Example.Open()
         report_rating()

@@ -18,6 +18,47 @@ Public Class ProjectTests
     End Sub
 
     <Fact>
+    Public Sub PreviousPageGivesBackAWorkingProjectFormAndNextPageComesBack()
+        Dim stem As String = Example.Open()
+        Dim main As bid_ana.bid = Forms.bid
+        main.Show()
+        Dim pe As bid_ana.projectedit = Forms.projectedit
+        Dim lv As bid_ana.Lv1 = Forms.Lv1
+        Dim working As Boolean = False
+        Dim boxes As Integer = 0
+        Dim tick As Integer = 0
+        ' One step a tick, each click posted so that the dialog it opens runs outside the tick.
+        Dim t As New Timer With {.Interval = 100}
+        AddHandler t.Tick, Sub()
+                               tick = tick + 1
+                               If tick = 1 Then pe.BeginInvoke(New MethodInvoker(AddressOf pe.next_page.PerformClick))
+                               If tick = 2 Then lv.BeginInvoke(New MethodInvoker(AddressOf lv.Button1.PerformClick))
+                               If tick = 3 Then
+                                   working = pe.Visible AndAlso pe.Enabled AndAlso Not lv.Visible
+                                   pe.BeginInvoke(New MethodInvoker(AddressOf pe.next_page.PerformClick))
+                               End If
+                               If tick = 4 Then
+                                   lv.t1.Text = "Alpha Works"
+                                   lv.BeginInvoke(New MethodInvoker(AddressOf lv.ok.PerformClick))
+                               End If
+                               If tick > 4 Then
+                                   For Each f As Form In Application.OpenForms.Cast(Of Form).ToList()
+                                       If f.Modal AndAlso f.GetType().Assembly IsNot GetType(bid_ana.bid).Assembly Then boxes = boxes + 1 : f.Close()
+                                   Next
+                               End If
+                               If tick > 50 Then lv.Close() : pe.Close()
+                           End Sub
+        t.Start()
+        pe.ShowDialog()
+        t.Dispose()
+        Assert.True(working)
+        Assert.Equal(1, boxes)
+        Assert.True(main.Enabled)
+        Assert.Equal("1,Alpha Works", File.ReadAllLines(stem & "00X")(0))
+        main.Dispose()
+    End Sub
+
+    <Fact>
     Public Sub BlankOrZeroAreaIsRefused()
         Example.Open()
         Dim f As bid_ana.projectedit = Forms.projectedit

@@ -62,6 +62,33 @@ Public Class ReportsTests
     End Sub
 
     <Fact>
+    Public Sub MissingBidderFileLeavesNoSumsForTheNextRun()
+        Dim stem As String = Example.Open()
+        File.Move(stem & "033", stem & "033.away")
+        Assert.Equal(1, Modals.CloseEach(Sub() report_bidder()))
+        Assert.Equal(1, Modals.CloseEach(Sub() report_bidder_A()))
+        File.Move(stem & "033.away", stem & "033")
+        report_bidder()
+        Assert.Contains(" Total Cost of Tender For Bidder no. 1 = 6517000", axb)
+        report_bidder_A()
+        Assert.Contains("1,Alpha Builders,ALL,6517000,", File.ReadAllText("tempx.txt"))
+    End Sub
+
+    <Fact>
+    Public Sub ItemFlagReportWithoutLimitsShowsNoEarlierReport()
+        Dim stem As String = Example.Open()
+        report_rating()
+        File.Delete(stem & "st1")
+        report_counter = 1
+        Dim menu As bid_ana.R_Menu_Item = Forms.R_Menu_Item
+        menu.Show()
+        Dim shown As New List(Of String)
+        Modals.DoubleClick(menu.List1, Sub(f) shown.Add(f.Text & If(TypeOf f Is bid_ana.Report_Form, "|" & CType(f, bid_ana.Report_Form).tb1.Text, "")))
+        menu.Close()
+        Assert.Equal({stem & "st1", "Bid Ana", "Report_Form|"}, shown.Distinct().OrderBy(Function(s) s, StringComparer.Ordinal).ToArray())
+    End Sub
+
+    <Fact>
     Public Sub RatingReportListsEachParameterForEachBidder()
         Example.Open()
         report_rating()
