@@ -116,7 +116,8 @@ Module Module1
     ''' One page of a printout in the shape of sections.PrintDoument1_PrintPage: from Y = 100 the
     ''' heading lines (the first large), wrapped at the right margin, the column headings of lv in
     ''' bold, then the rows of lv and the foot lines from itm on, each cell at its X, and
-    ''' "Page No. : pn" at the foot of the page. A column hidden on screen (width 0) is left out. itm and pn carry over to the next page, which starts again with the headings.
+    ''' "Page No. : pn" at the foot of the page. A column hidden on screen (width 0) is left out.
+    ''' itm and pn carry over to the next page, which starts again with the headings.
     ''' Positions are in points, as Mono draws a printer page whatever its PageUnit says; the
     ''' paper size in hundredths of an inch is turned into points for the margins.
     ''' </summary>

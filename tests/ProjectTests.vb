@@ -25,7 +25,6 @@ Public Class ProjectTests
         Dim pe As bid_ana.projectedit = Forms.projectedit
         Dim lv As bid_ana.Lv1 = Forms.Lv1
         Dim working As Boolean = False
-        Dim boxes As Integer = 0
         Dim tick As Integer = 0
         ' One step a tick, each click posted so that the dialog it opens runs outside the tick.
         Dim t As New Timer With {.Interval = 100}
@@ -41,18 +40,12 @@ Public Class ProjectTests
                                    lv.t1.Text = "Alpha Works"
                                    lv.BeginInvoke(New MethodInvoker(AddressOf lv.ok.PerformClick))
                                End If
-                               If tick > 4 Then
-                                   For Each f As Form In Application.OpenForms.Cast(Of Form).ToList()
-                                       If f.Modal AndAlso f.GetType().Assembly IsNot GetType(bid_ana.bid).Assembly Then boxes = boxes + 1 : f.Close()
-                                   Next
-                               End If
                                If tick > 50 Then lv.Close() : pe.Close()
                            End Sub
         t.Start()
-        pe.ShowDialog()
+        Assert.Equal(1, Modals.CloseEach(Sub() pe.ShowDialog(), Nothing, True))
         t.Dispose()
         Assert.True(working)
-        Assert.Equal(1, boxes)
         Assert.True(main.Enabled)
         Assert.Equal("1,Alpha Works", File.ReadAllLines(stem & "00X")(0))
         main.Dispose()
