@@ -15,8 +15,8 @@ Public Class C_Menu
             a2 = Data(1)
             List1.Items.Add(a1 & " : " & a2)
         End While
-        ' An empty bidder file makes this line throw.
-        List1.SelectedIndex = 0
+        ' An empty bidder file leaves nothing to select.
+        If List1.Items.Count > 0 Then List1.SelectedIndex = 0
         parser.Close()
         parser = Nothing
     End Sub

@@ -14,8 +14,8 @@ Public Class C_Menu_Item
             a2 = Data(1)
             List1.Items.Add(a1 & " : " & a2)
         End While
-        ' This throws if the sec file has no rows.
-        List1.SelectedIndex = 0
+        ' A sec file with no rows leaves nothing to select.
+        If List1.Items.Count > 0 Then List1.SelectedIndex = 0
         parser.Close()
         parser = Nothing
     End Sub

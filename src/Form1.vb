@@ -84,9 +84,9 @@ Module Module8
         parser.Close()
         parser = Nothing
         Dim startdt, lastdt As Date
-        ' CDate parses using the current culture and throws on text it cannot read. The dates are
+        ' The dates are read as month/day/year in any culture, and other text throws. They are
         ' then rebuilt as day/month/year without zero padding.
-        startdt = CDate(a9) : lastdt = CDate(a10)
+        startdt = Date.Parse(a9, Globalization.CultureInfo.InvariantCulture) : lastdt = Date.Parse(a10, Globalization.CultureInfo.InvariantCulture)
         a9 = startdt.Day.ToString() + "/" + startdt.Month.ToString() + "/" + startdt.Year.ToString()
         a10 = lastdt.Day.ToString() + "/" + lastdt.Month.ToString() + "/" + lastdt.Year.ToString()
         tit = tit + " File Name : " & file_name & vbCrLf
@@ -221,6 +221,7 @@ Module Module9
             fxz = ax + p1 + Trim(counter.ToString())
             If System.IO.File.Exists(fxz) = False Then
                 MsgBox("The source file does not exist!", MsgBoxStyle.Exclamation, fxz)
+                parser.Close()
                 Exit Sub
             End If
             ccc = 0 : tc = 0

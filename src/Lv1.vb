@@ -1,6 +1,6 @@
 ''' <summary>
 ''' Data-entry form with one list row per contractor. MultiSelect is False, so SelectedItems(0) is
-''' always the current record, and selecting an item moves the selection to it.
+''' the current record while a row is selected, and selecting an item moves the selection to it.
 ''' </summary>
 Public Class Lv1
 
@@ -36,9 +36,9 @@ Public Class Lv1
             a6 = currentRow(5)
             a7 = currentRow(6)
             a8 = currentRow(7)
-            ' Fields 8 and 9 must parse as dates, because CDate throws on any other text.
-            a9 = CStr(CDate(currentRow(8)))
-            a10 = CStr(CDate(currentRow(9)))
+            ' Fields 8 and 9 must parse as month/day/year dates, or Date.Parse throws.
+            a9 = CStr(Date.Parse(currentRow(8), Globalization.CultureInfo.InvariantCulture))
+            a10 = CStr(Date.Parse(currentRow(9), Globalization.CultureInfo.InvariantCulture))
             a11 = currentRow(10)
             a12 = currentRow(11)
             a13 = currentRow(12)
@@ -79,8 +79,9 @@ Public Class Lv1
                 Litem.SubItems.Add("")
             Next
         End If
-        ' Item 0 must exist here. An empty companion file or a zero count in a18 leaves the list
-        ' empty.
+        ' An empty companion file or a zero count in a18 leaves the list empty, with no row to
+        ' select.
+        If ListView1.Items.Count = 0 Then Exit Sub
         ListView1.Items(0).Selected = True
         t1.Text = ListView1.SelectedItems(0).SubItems(1).Text
         xxx = ListView1.SelectedItems(0).Index + 1
@@ -119,8 +120,8 @@ Public Class Lv1
                 ListView1.Items(k).Selected = True
 
                 ' Each line is written as "number,name", numbered from 1, which is the same shape
-                ' Lv1_Load reads back into a1 and a2.
-                filetxt2 = (k + 1).ToString & "," & ListView1.SelectedItems(0).SubItems(1).Text
+                ' Lv1_Load reads back into a1 and a2; a name holding a comma goes in quotes.
+                filetxt2 = (k + 1).ToString & "," & csv_field(ListView1.SelectedItems(0).SubItems(1).Text)
                 sr.WriteLine(filetxt2)
             Next
             sr.Close()
@@ -134,19 +135,18 @@ Public Class Lv1
     End Sub
 
     ''' <summary>
-    ''' Every keystroke is copied into the selected row, so a row must be selected whenever the list
-    ''' has items.
+    ''' Every keystroke is copied into the selected row; with no row selected it goes nowhere.
     ''' </summary>
     Private Sub t1_TextChanged(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles t1.TextChanged
         r = ListView1.Items.Count
-        If r > 0 Then
+        If ListView1.SelectedItems.Count > 0 Then
             ListView1.SelectedItems(0).SubItems(1).Text = t1.Text
         End If
     End Sub
 
     Private Sub ListView1_Click(ByVal sender As Object, ByVal e As System.EventArgs) Handles ListView1.Click
         r = ListView1.Items.Count
-        If r > 0 Then
+        If ListView1.SelectedItems.Count > 0 Then
             xxx = ListView1.SelectedItems(0).Index + 1
             gp1.Text = " Edit Record No. : " & LTrim(xxx.ToString) & " "
             t1.Text = ListView1.SelectedItems(0).SubItems(1).Text
@@ -155,7 +155,7 @@ Public Class Lv1
 
     Private Sub ListView1_KeyDown(ByVal sender As Object, ByVal e As System.Windows.Forms.KeyEventArgs) Handles ListView1.KeyDown
         r = ListView1.Items.Count
-        If r > 0 Then
+        If ListView1.SelectedItems.Count > 0 Then
             t1.Text = ListView1.SelectedItems(0).SubItems(1).Text
             xxx = ListView1.SelectedItems(0).Index + 1
             gp1.Text = " Edit Record No. : " & LTrim(xxx.ToString) & " "
@@ -168,7 +168,7 @@ Public Class Lv1
     ''' </summary>
     Private Sub ListView1_KeyUp(ByVal sender As Object, ByVal e As System.Windows.Forms.KeyEventArgs) Handles ListView1.KeyUp
         r = ListView1.Items.Count
-        If r > 0 Then
+        If ListView1.SelectedItems.Count > 0 Then
             t1.Text = ListView1.SelectedItems(0).SubItems(1).Text
             xxx = ListView1.SelectedItems(0).Index + 1
             gp1.Text = " Edit Record No. : " & LTrim(xxx.ToString) & " "
@@ -177,7 +177,7 @@ Public Class Lv1
 
     Private Sub next_rec_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles next_rec.Click
         r = ListView1.Items.Count
-        If r > 0 Then
+        If ListView1.SelectedItems.Count > 0 Then
             xxx = ListView1.SelectedItems(0).Index
             Dim pxn As Integer
             pxn = xxx + 1
@@ -196,7 +196,7 @@ Public Class Lv1
 
     Private Sub previous_record_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles previous_record.Click
         r = ListView1.Items.Count
-        If r > 0 Then
+        If ListView1.SelectedItems.Count > 0 Then
             xxx = ListView1.SelectedItems(0).Index
             Dim pxn As Integer
             pxn = xxx - 1
@@ -271,7 +271,7 @@ Public Class Lv1
 
     Private Sub copy_all_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles copy_all.Click
         r = ListView1.Items.Count
-        If r > 0 Then
+        If ListView1.SelectedItems.Count > 0 Then
             Dim k As Integer
             Dim s1 As String
             ' The current row's name is copied to every row. The loop leaves the last row
@@ -288,14 +288,14 @@ Public Class Lv1
 
     Private Sub copyr_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles copyr.Click
         r = ListView1.Items.Count
-        If r > 0 Then
+        If ListView1.SelectedItems.Count > 0 Then
             copys = ListView1.SelectedItems(0).SubItems(1).Text
         End If
     End Sub
 
     Private Sub paster_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles paster.Click
         r = ListView1.Items.Count
-        If r > 0 Then
+        If ListView1.SelectedItems.Count > 0 Then
             ListView1.SelectedItems(0).SubItems(1).Text = copys
             t1.Text = copys
             t1.Focus()

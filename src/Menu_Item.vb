@@ -15,8 +15,8 @@ Public Class Menu_Item
             ' before the colon.
             Me.List1.Items.Add(a1 & " : " & a2)
         Loop
-        ' Assumes the section file has at least one row.
-        List1.SelectedIndex = 0
+        ' A section file with no rows leaves nothing to select.
+        If List1.Items.Count > 0 Then List1.SelectedIndex = 0
         parser.Close()
         parser = Nothing
     End Sub

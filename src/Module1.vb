@@ -67,7 +67,8 @@ Module Module1
     Public apppath As String
 
     ''' <summary>
-    ''' Comma is the only delimiter, so a field containing a comma splits into two.
+    ''' Comma is the only delimiter, so a field containing a comma splits into two unless it is
+    ''' written in quotes, as csv_field writes it.
     ''' </summary>
     Public delimiters() As String = {","}
 
@@ -83,6 +84,15 @@ Module Module1
     Function fk(ByRef xxx As Double) As Double
         xxx = Math.Round(xxx, 2)
         Return xxx
+    End Function
+
+    ''' <summary>
+    ''' A value as one field of a comma-separated file: a value holding a comma or a quote goes in
+    ''' quotes, its quotes doubled, so that TextFieldParser reads it back whole.
+    ''' </summary>
+    Function csv_field(ByVal s As String) As String
+        If InStr(s, ",") > 0 Or InStr(s, """") > 0 Then Return """" & Replace(s, """", """""") & """"
+        Return s
     End Function
 
     ''' <summary>

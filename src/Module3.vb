@@ -69,8 +69,8 @@ Module Module3
         tit = tit & " File Name : " & file_name & vbCrLf
         tit = tit & " Date : " & Format(DateTime.Today, "dd MMMM yyyy") & vbCrLf & vbCrLf
         '...now time correction to remove hrs
-        bdate = a9
-        adate = a10
+        bdate = Date.Parse(a9, Globalization.CultureInfo.InvariantCulture)
+        adate = Date.Parse(a10, Globalization.CultureInfo.InvariantCulture)
         zdx = CDate(bdate)
         tempx = CDate(adate)
 

@@ -66,10 +66,10 @@ Module Module4
         parser.Close()
         parser = Nothing
 
-        ' CDate parses with the current culture and throws if the text is not a date. The rewrite
+        ' The dates are read as month/day/year in any culture, and other text throws. The rewrite
         ' gives day/month/year without leading zeros.
-        Dim cmDate As Date = CDate(a9)
-        Dim expDate As Date = CDate(a10)
+        Dim cmDate As Date = Date.Parse(a9, Globalization.CultureInfo.InvariantCulture)
+        Dim expDate As Date = Date.Parse(a10, Globalization.CultureInfo.InvariantCulture)
         a9 = cmDate.Day.ToString & "/" & cmDate.Month.ToString & "/" & cmDate.Year.ToString
         a10 = expDate.Day.ToString & "/" & expDate.Month.ToString & "/" & expDate.Year.ToString
 
@@ -195,8 +195,11 @@ Module Module4
                 If Not System.IO.File.Exists(fxz) Then
                     MsgBox("The source file does not exist!", MsgBoxStyle.Exclamation, fxz)
                     ' Leaving here returns with axb holding only the lines built so far. s1 is
-                    ' cleared, as at the end, so the next run starts from zero totals.
+                    ' cleared, as at the end, so the next run starts from zero totals, and the
+                    ' lists still open are closed.
                     Erase s1
+                    parser3.Close()
+                    parser.Close()
                     Exit Sub
                 End If
 

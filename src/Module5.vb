@@ -62,9 +62,9 @@ Module Module5
 
         parser.Close()
         parser = Nothing
-        ' CDate uses the current culture and throws on text that is not a date.
-        cmDate = CDate(a9)
-        expDate = CDate(a10)
+        ' The dates are month/day/year in any culture; other text throws.
+        cmDate = Date.Parse(a9, Globalization.CultureInfo.InvariantCulture)
+        expDate = Date.Parse(a10, Globalization.CultureInfo.InvariantCulture)
         a9 = cmDate.Day.ToString & "/" & cmDate.Month.ToString & "/" & cmDate.Year.ToString
         a10 = expDate.Day.ToString & "/" & expDate.Month.ToString & "/" & expDate.Year.ToString
 
@@ -154,9 +154,11 @@ Module Module5
 
                 ' This is checked once per standard item, so a missing bidder file goes unnoticed
                 ' when the section's standard file has no rows. Leaving returns with axb only
-                ' partly built.
+                ' partly built, and closes the files still open.
                 If Not System.IO.File.Exists(fxz) Then
                     MsgBox("The source file does not exist!", MsgBoxStyle.Exclamation, fxz)
+                    parser1.Close()
+                    parser.Close()
                     Exit Sub
                 End If
                 ' The bidder file is reopened and scanned from the start for every standard item.

@@ -189,12 +189,15 @@ Module Module6
                 fxz = ax & a1 & k1
                 tcb = 0
                 ' A missing bidder file stops the whole report. Closing sw keeps the rows already
-                ' written in tempx.txt; s1 is cleared as at the end, so a re-run starts from zeros.
+                ' written in tempx.txt; s1 is cleared as at the end, so a re-run starts from zeros,
+                ' and the lists still open are closed.
                 If System.IO.File.Exists(fxz) = False Then
                     MsgBox("The source file does not exist!", MsgBoxStyle.Exclamation, fxz)
                     sw.Close()
                     sw.Dispose()
                     s1 = Nothing
+                    parser3.Close()
+                    parser.Close()
                     Exit Sub
                 End If
                 parser2 = My.Computer.FileSystem.OpenTextFieldParser(fxz)
@@ -232,7 +235,7 @@ Module Module6
                 ' bidder's ALL total can include sections that have no row of their own.
                 s1(Val(k1)) = s1(Val(k1)) + tcb
                 If tc > 0 Then
-                    sw.Write(k1 & "," & k2 & "," & a1 & "," & Math.Round(tcb, 2).ToString & ", " & vbCrLf)
+                    sw.Write(k1 & "," & csv_field(k2) & "," & a1 & "," & Math.Round(tcb, 2).ToString & ", " & vbCrLf)
                 End If
 
 
@@ -255,7 +258,7 @@ Module Module6
             ' k1 still holds the last bidder number read, so the totals assume bidders are
             ' numbered 1 up to it. A missing number prints an empty name and 0.
             For i = 1 To Val(k1)
-                sw.Write(i.ToString & "," & s2(i) & "," & "ALL" & "," & Math.Round(s1(i), 2).ToString & ", " & vbCrLf)
+                sw.Write(i.ToString & "," & csv_field(s2(i)) & "," & "ALL" & "," & Math.Round(s1(i), 2).ToString & ", " & vbCrLf)
             Next
         End If
 

@@ -108,11 +108,11 @@ Module Module7
         parser.Close()
         parser = Nothing
 
-        ' CDate parses with the current culture and throws on text that is not a date. The ninth
+        ' The dates are read as month/day/year in any culture, and other text throws. The ninth
         ' field is shown as Commencement Date and the tenth as Expected Completion Date, both as
         ' day/month/year without leading zeros.
-        end1 = CDate(a9)
-        start1 = CDate(a10)
+        end1 = Date.Parse(a9, Globalization.CultureInfo.InvariantCulture)
+        start1 = Date.Parse(a10, Globalization.CultureInfo.InvariantCulture)
         a9 = end1.Day.ToString & "/" & end1.Month.ToString & "/" & end1.Year.ToString
         a10 = start1.Day.ToString & "/" & start1.Month.ToString & "/" & start1.Year.ToString
 

@@ -15,7 +15,7 @@ Public Class R_Menu_Item
             a2 = Data(1)
             List1.Items.Add(a1 + " : " + a2)
         End While
-        List1.SelectedIndex = 0
+        If List1.Items.Count > 0 Then List1.SelectedIndex = 0
         parser.Close()
         parser = Nothing
     End Sub

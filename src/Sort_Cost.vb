@@ -23,21 +23,21 @@ Public Class Sort_Cost
 
     Private Sub ListView1_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles ListView1.Click
         r = ListView1.Items.Count
-        If r <= 0 Then Exit Sub
+        If ListView1.SelectedItems.Count = 0 Then Exit Sub
         xxx = ListView1.SelectedItems(0).Index + 1
         gp1.Text = " Record No. : " & LTrim(xxx.ToString) & " of " & Trim(r.ToString)
     End Sub
 
     Private Sub ListView1_KeyDown(ByVal sender As Object, ByVal e As System.Windows.Forms.KeyEventArgs) Handles ListView1.KeyDown
         r = ListView1.Items.Count
-        If r <= 0 Then Exit Sub
+        If ListView1.SelectedItems.Count = 0 Then Exit Sub
         xxx = ListView1.SelectedItems(0).Index + 1
         gp1.Text = " Record No. : " & LTrim(xxx.ToString) & " of " & Trim(r.ToString)
     End Sub
 
     Private Sub ListView1_KeyUp(ByVal sender As Object, ByVal e As System.Windows.Forms.KeyEventArgs) Handles ListView1.KeyUp
         r = ListView1.Items.Count
-        If r <= 0 Then Exit Sub
+        If ListView1.SelectedItems.Count = 0 Then Exit Sub
         xxx = ListView1.SelectedItems(0).Index + 1
         gp1.Text = " Record No. : " & LTrim(xxx.ToString) & " of " & Trim(r.ToString)
     End Sub
@@ -45,7 +45,7 @@ Public Class Sort_Cost
     Private Sub next_rec_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles next_rec.Click
         Dim x As Integer
         r = ListView1.Items.Count
-        If r <= 0 Then Exit Sub
+        If ListView1.SelectedItems.Count = 0 Then Exit Sub
         xxx = ListView1.SelectedItems(0).Index
         x = xxx + 1
         ' Next stops at the last row instead of wrapping around.
@@ -59,7 +59,7 @@ Public Class Sort_Cost
     Private Sub previous_record_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles previous_record.Click
         Dim x As Integer
         r = ListView1.Items.Count
-        If r <= 0 Then Exit Sub
+        If ListView1.SelectedItems.Count = 0 Then Exit Sub
         xxx = ListView1.SelectedItems(0).Index
         x = xxx - 1
         ' Prev stops at the first row.
@@ -190,7 +190,7 @@ Public Class Sort_Cost
                 z = Math.Round(Val(a4), 2)
             End If
             If a1 <> "0" Then
-                y = Math.Round(Val(a4))
+                y = Math.Round(Val(a4), 2)
                 ' For example, with p1 = 10 and a standard cost of 1000, a bidder cost of 1100 or
                 ' more is marked "###". The mark is only applied when p1 is above zero.
                 If y >= Math.Round(CSng((Val(p1) / 100#) + 1) * z, 2) And Math.Round(CSng(Val(p1)), 2) > 0 Then
@@ -280,9 +280,9 @@ Public Class Sort_Cost
 
     Private Sub ListView1_ColumnClick(ByVal sender As System.Object, ByVal e As System.Windows.Forms.ColumnClickEventArgs) Handles ListView1.ColumnClick
         Dim ListViewColumnSorter1 As New ListViewColumnSorter
-        ListViewColumnSorter1.SortColumn = e.Column
-        ' Order is Shared, so this new sorter still sees the order from the previous click and
-        ' flips it. Each header click therefore toggles between ascending and descending.
+        ' Column and order are Shared, so this new sorter still sees those of the previous click.
+        ' A click on the same header toggles between ascending and descending, and a click on
+        ' another header starts ascending.
         If e.Column = ListViewColumnSorter1.SortColumn Then
             If ListViewColumnSorter1.Order = SortOrder.Ascending Then
                 ListViewColumnSorter1.Order = SortOrder.Descending
@@ -353,8 +353,9 @@ Public Class Sort_Cost
             listviewX = CType(x, ListViewItem)
             listviewY = CType(y, ListViewItem)
             ' Both cells go through Val, so sorting is numeric. "20" sorts before "100", and text
-            ' such as bidder names compares as 0.
+            ' such as bidder names compares as 0, so cells that tie that way sort as text.
             compareResult = ObjectCompare.Compare(Val(listviewX.SubItems(ColumnToSort).Text), Val(listviewY.SubItems(ColumnToSort).Text))
+            If compareResult = 0 Then compareResult = ObjectCompare.Compare(listviewX.SubItems(ColumnToSort).Text, listviewY.SubItems(ColumnToSort).Text)
             If (OrderOfSort = SortOrder.Ascending) Then
                 Return compareResult
             ElseIf (OrderOfSort = SortOrder.Descending) Then

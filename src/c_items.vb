@@ -30,7 +30,7 @@ Public Class C_Items
     End Sub
     Private Sub ListView1_Click(ByVal sender As Object, ByVal e As System.EventArgs) Handles ListView1.Click
         r = ListView1.Items.Count
-        If (r > 0) Then
+        If (ListView1.SelectedItems.Count > 0) Then
             ' Record numbers shown to the user are 1-based, while item indexes are 0-based.
             xxx = ListView1.SelectedItems(0).Index + 1
             gp1.Text = " Record No. : " + LTrim(xxx.ToString) + " of " + Trim(r.ToString)
@@ -48,7 +48,7 @@ Public Class C_Items
     ''' </summary>
     Private Sub ListView1_KeyDown(ByVal sender As Object, ByVal e As System.Windows.Forms.KeyEventArgs) Handles ListView1.KeyDown
         r = ListView1.Items.Count
-        If (r > 0) Then
+        If (ListView1.SelectedItems.Count > 0) Then
             t1.Text = ListView1.SelectedItems(0).Text
             t2.Text = ListView1.SelectedItems(0).SubItems(1).Text
             t3.Text = ListView1.SelectedItems(0).SubItems(2).Text
@@ -61,7 +61,7 @@ Public Class C_Items
 
     Private Sub ListView1_KeyUp(ByVal sender As Object, ByVal e As System.Windows.Forms.KeyEventArgs) Handles ListView1.KeyUp
         r = ListView1.Items.Count
-        If (r > 0) Then
+        If (ListView1.SelectedItems.Count > 0) Then
             t1.Text = ListView1.SelectedItems(0).Text
             t2.Text = ListView1.SelectedItems(0).SubItems(1).Text
             t3.Text = ListView1.SelectedItems(0).SubItems(2).Text
@@ -75,7 +75,7 @@ Public Class C_Items
 
     Private Sub next_rec_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles next_rec.Click
         r = ListView1.Items.Count            ' total Records
-        If (r > 0) Then
+        If (ListView1.SelectedItems.Count > 0) Then
             xxx = ListView1.SelectedItems(0).Index      ' last record
             Dim xxy As Integer = xxx + 1
             ' Stays on the last row instead of running past the end.
@@ -103,7 +103,7 @@ Public Class C_Items
 
     Private Sub previous_record_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles previous_record.Click
         r = ListView1.Items.Count
-        If (r > 0) Then
+        If (ListView1.SelectedItems.Count > 0) Then
             xxx = ListView1.SelectedItems(0).Index
             Dim xxy As Integer = xxx - 1
             ' Stays on the first row instead of going below index 0.
@@ -210,7 +210,7 @@ Public Class C_Items
 
     Private Sub copy_all_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles copy_all.Click
         r = ListView1.Items.Count
-        If (r > 0) Then
+        If (ListView1.SelectedItems.Count > 0) Then
             ' The selected row's rate is copied into every row. The section total in t6 is not
             ' recomputed here.
             a5 = ListView1.SelectedItems(0).SubItems(4).Text
@@ -231,7 +231,7 @@ Public Class C_Items
 
     Private Sub copyr_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles copyr.Click
         r = ListView1.Items.Count
-        If (r > 0) Then
+        If (ListView1.SelectedItems.Count > 0) Then
             ' Only stores the selected rate. The table is unchanged until Paste or Copy All.
             a5 = ListView1.SelectedItems(0).SubItems(4).Text
         End If
@@ -239,7 +239,7 @@ Public Class C_Items
 
     Private Sub paster_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles paster.Click
         r = ListView1.Items.Count
-        If (r > 0) Then
+        If (ListView1.SelectedItems.Count > 0) Then
             ' Pastes the last copied rate. After a load with no Copy, a5 still holds the rate read
             ' from the final CSV row.
             ListView1.SelectedItems(0).SubItems(4).Text = a5
@@ -318,8 +318,8 @@ Public Class C_Items
         r = ListView1.Items.Count
         If (r > 0) Then
             rorigin = r                        ' total records in table
-            ' The first row is selected so the navigation buttons always find a SelectedItems(0)
-            ' to start from.
+            ' The first row is selected so the navigation buttons find a SelectedItems(0) to start
+            ' from.
             ListView1.Items(0).Selected = True
             xxx = 1
             gp1.Text = " Record No. : " + LTrim(xxx.ToString) + " of " + Trim(r.ToString)

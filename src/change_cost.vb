@@ -23,7 +23,7 @@ Public Class change_cost
     Dim X1, X2, X3, X4, X5, X6, X7, X8, X9, X10, X11, X12, X13, X14, Y, pn, itm As Integer
     Private Sub ListView1_Click(ByVal sender As Object, ByVal e As System.EventArgs) Handles ListView1.Click
         r = ListView1.Items.Count
-        If r > 0 Then
+        If ListView1.SelectedItems.Count > 0 Then
             xxx = ListView1.SelectedItems(0).Index
             ' The shown record number is 1-based, while the item index is 0-based.
             xxx = xxx + 1
@@ -32,14 +32,14 @@ Public Class change_cost
     End Sub
     Private Sub ListView1_KeyDown(ByVal sender As Object, ByVal e As System.Windows.Forms.KeyEventArgs) Handles ListView1.KeyDown
         r = ListView1.Items.Count
-        If r > 0 Then
+        If ListView1.SelectedItems.Count > 0 Then
             xxx = ListView1.SelectedItems(0).Index + 1
             gp1.Text = " Record No. : " + LTrim(xxx.ToString) + " of " + Trim(r.ToString)
         End If
     End Sub
     Private Sub ListView1_KeyUp(ByVal sender As Object, ByVal e As System.Windows.Forms.KeyEventArgs) Handles ListView1.KeyUp
         r = ListView1.Items.Count
-        If r > 0 Then
+        If ListView1.SelectedItems.Count > 0 Then
             xxx = ListView1.SelectedItems(0).Index
             xxx = xxx + 1
             gp1.Text = " Record No. : " + LTrim(xxx.ToString) + " of " + Trim(r.ToString)
@@ -47,7 +47,7 @@ Public Class change_cost
     End Sub
     Private Sub next_rec_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles next_rec.Click
         r = ListView1.Items.Count
-        If r > 0 Then
+        If ListView1.SelectedItems.Count > 0 Then
             xxx = ListView1.SelectedItems(0).Index
             Dim nx As Integer = xxx + 1
             ' Next stays on the last row instead of running past the end.
@@ -60,7 +60,7 @@ Public Class change_cost
     End Sub
     Private Sub previous_record_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles previous_record.Click
         r = ListView1.Items.Count
-        If r > 0 Then
+        If ListView1.SelectedItems.Count > 0 Then
             xxx = ListView1.SelectedItems(0).Index
             Dim px As Integer = xxx - 1
             ' Prev stays on the first row.
@@ -251,7 +251,7 @@ Public Class change_cost
         ' file_name, because the first loop overwrites it on every row.
         ReDim Preserve j1(nb), j2(nb), j3(nb), j4(nb), jcost(nb)
         r = ListView1.Items.Count
-        If r < 0 Then
+        If r <= 0 Then
             Exit Sub
         End If
         For i = 0 To r - 1
@@ -288,7 +288,7 @@ Public Class change_cost
         If r > 0 Then
             ListView1.Items(0).Selected = True
             xxx = 1
-            gp1.Text = " Record No. : " + LTrim(xxx.ToString) + " of " + Trim(r.ToString)
+            gp1.Text = " Record No. : " + LTrim(xxx.ToString) + " of " + Trim(ListView1.Items.Count.ToString)
             ListView1.Focus()
             ListView1.EnsureVisible(0)
             Litem = Nothing
@@ -340,7 +340,7 @@ Public Class change_cost
         Dim ax3 As String = "* Click Column Header to Sort Cost in A/D Order." + vbCrLf
         Dim ax4 As String = "* Any other Column can be sorted similarly." + vbCrLf
         Dim ax5 As String = "* Remove Button Deletes selected Row." + vbCrLf
-        MsgBox(ax1 + ax2 + ax3 + ax4, , "Please Note:")
+        MsgBox(ax1 + ax2 + ax3 + ax4 + ax5, , "Please Note:")
         ListView1.Focus()
     End Sub
     Private Sub printx_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles printx.Click
@@ -357,9 +357,9 @@ Public Class change_cost
     Public Class ListViewColumnSorter
         Implements IComparer
         ''' <summary>
-        ''' ColumnToSort and OrderOfSort are Shared, so each new sorter starts with the order left
-        ''' by the previous click. Each header click therefore flips between ascending and
-        ''' descending.
+        ''' ColumnToSort and OrderOfSort are Shared, so each new sorter starts with the column and
+        ''' order left by the previous click. A click on the same header therefore flips between
+        ''' ascending and descending, and a click on another header starts ascending.
         ''' </summary>
         Private Shared ColumnToSort As Integer
         Private Shared OrderOfSort As SortOrder
@@ -373,9 +373,10 @@ Public Class change_cost
             Dim listviewY As ListViewItem
             listviewX = CType(x, ListViewItem)
             listviewY = CType(y, ListViewItem)
-            ' Both cells go through Val, so every column sorts as a number. Text such as a name
-            ' becomes 0 and compares equal to other text.
+            ' Both cells go through Val, so a column of numbers sorts as numbers. Text such as a
+            ' name becomes 0, and cells that tie that way sort as text.
             compareResult = ObjectCompare.Compare(Val(listviewX.SubItems(ColumnToSort).Text), Val(listviewY.SubItems(ColumnToSort).Text))
+            If compareResult = 0 Then compareResult = ObjectCompare.Compare(listviewX.SubItems(ColumnToSort).Text, listviewY.SubItems(ColumnToSort).Text)
             If (OrderOfSort = SortOrder.Ascending) Then
                 Return compareResult
             ElseIf (OrderOfSort = SortOrder.Descending) Then
@@ -403,7 +404,6 @@ Public Class change_cost
     End Class
     Private Sub ListView1_ColumnClick(ByVal sender As Object, ByVal e As System.Windows.Forms.ColumnClickEventArgs) Handles ListView1.ColumnClick
         Dim LVS As ListViewColumnSorter = New ListViewColumnSorter()
-        LVS.SortColumn = e.Column
         If (e.Column = LVS.SortColumn) Then
             If (LVS.Order = SortOrder.Ascending) Then
                 LVS.Order = SortOrder.Descending

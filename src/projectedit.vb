@@ -36,10 +36,10 @@ Public Class projectedit
             a6.Text = Data(5)
             a7.Text = Data(6)
             a8.Text = Data(7)
-            ' Fields 8 and 9 come back as the month/day/year strings written by next_page_Click
-            ' and are converted implicitly to dates.
-            a9.Value = Data(8)
-            a10.Value = Data(9)
+            ' Fields 8 and 9 come back as the month/day/year strings written by next_page_Click,
+            ' read as such in any culture.
+            a9.Value = Date.Parse(Data(8), Globalization.CultureInfo.InvariantCulture)
+            a10.Value = Date.Parse(Data(9), Globalization.CultureInfo.InvariantCulture)
             a11.Text = Data(10)
             a12.Text = Data(11)
             a13.Text = Data(12)
@@ -123,6 +123,7 @@ Public Class projectedit
         dc2 = memoryGraphics.GetHdc()
         BitBlt(dc2, 0, 0, Me.ClientRectangle.Width, Me.ClientRectangle.Height, dc1, 0, 0, &HCC0020)
         ' The clone keeps its own copy for PrintPage, because memoryImage is disposed just below.
+        If Print_Image IsNot Nothing Then Print_Image.Dispose()
         Print_Image = memoryImage.Clone
         g1.ReleaseHdc(dc1)
         memoryGraphics.ReleaseHdc(dc2)
@@ -161,6 +162,9 @@ Public Class projectedit
             End If
             i = i + 1
         Loop Until i > 100000000
+        ' When the count runs out first, as from second 54 on, the buttons come back all the same.
+        printy.Visible = True
+        next_page.Visible = True
 
     End Sub
 
@@ -226,26 +230,26 @@ Public Class projectedit
 
         Dim dt4 As String
 
-        s1 = a1.Text
-        s2 = a2.Text
-        s3 = a3.Text
-        s4 = a4.Text
-        s5 = a5.Text
-        s6 = a6.Text
-        s7 = a7.Text
-        s8 = a8.Text
+        s1 = csv_field(a1.Text)
+        s2 = csv_field(a2.Text)
+        s3 = csv_field(a3.Text)
+        s4 = csv_field(a4.Text)
+        s5 = csv_field(a5.Text)
+        s6 = csv_field(a6.Text)
+        s7 = csv_field(a7.Text)
+        s8 = csv_field(a8.Text)
         ' Dates are saved as month/day/year without leading zeros.
         dt4 = a9.Value.Month.ToString & "/" & a9.Value.Day.ToString & "/" & a9.Value.Year.ToString
         s9 = dt4
         dt4 = a10.Value.Month.ToString & "/" & a10.Value.Day.ToString & "/" & a10.Value.Year.ToString
         s10 = dt4
 
-        s11 = a11.Text
-        s12 = a12.Text
-        s13 = a13.Text
-        s14 = a14.Text
-        s15 = a15.Text
-        s16 = a16.Text
+        s11 = csv_field(a11.Text)
+        s12 = csv_field(a12.Text)
+        s13 = csv_field(a13.Text)
+        s14 = csv_field(a14.Text)
+        s15 = csv_field(a15.Text)
+        s16 = csv_field(a16.Text)
         s17 = "%%%%"
         s18 = a18.Text
         s19 = "***"
@@ -267,8 +271,8 @@ Public Class projectedit
         s35 = "***"
 
 
-        ' Replaces the whole file with one unterminated line of 35 fields. Values are written
-        ' unquoted, so the positions hold only while no value contains a comma.
+        ' Replaces the whole file with one unterminated line of 35 fields. A typed value that holds
+        ' a comma is written in quotes (csv_field), so the positions hold.
         sw = File.CreateText(file_name)
         sw.Write(s1 & "," & s2 & "," & s3 & "," & s4 & "," & s5 & ",")
         sw.Write(s6 & "," & s7 & "," & s8 & "," & s9 & "," & s10 & ",")

@@ -3,8 +3,8 @@ Imports System.Drawing.Printing
 
 ''' <summary>
 ''' Editor for section or group codes and their descriptions. The list holds the working rows. t1
-''' and t2 edit the selected row in place through their TextChanged handlers, so every handler below
-''' assumes a row is selected whenever the list is not empty.
+''' and t2 edit the selected row in place through their TextChanged handlers, and every handler below
+''' that reads the selected row does nothing while no row is selected.
 ''' </summary>
 Public Class sections
     Dim copyx As String
@@ -82,8 +82,8 @@ Public Class sections
         parser.Close()
         parser = Nothing
 
-        ' Item 0 is read without a count check, so the companion file must hold at least one
-        ' record.
+        ' An empty companion file leaves no record to select.
+        If ListView1.Items.Count = 0 Then Exit Sub
         ListView1.Items(0).Selected = True
         t1.Text = ListView1.Items(0).Text
         t2.Text = ListView1.Items(0).SubItems(1).Text
@@ -98,7 +98,7 @@ Public Class sections
 
     Private Sub t1_TextChanged(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles t1.TextChanged
         r = ListView1.Items.Count()
-        If r > 0 Then
+        If ListView1.SelectedItems.Count > 0 Then
             ' Writes the typed code straight into the selected row. Navigation handlers set t1
             ' only after changing the selection, so the write lands on the new row with that row's
             ' own value.
@@ -108,7 +108,7 @@ Public Class sections
 
     Private Sub t2_TextChanged(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles t2.TextChanged
         r = ListView1.Items.Count()
-        If r > 0 Then
+        If ListView1.SelectedItems.Count > 0 Then
             ListView1.SelectedItems(0).SubItems(1).Text = t2.Text
         End If
     End Sub
@@ -116,7 +116,7 @@ Public Class sections
 
     Private Sub ListView1_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles ListView1.Click
         r = ListView1.Items.Count()
-        If r > 0 Then
+        If ListView1.SelectedItems.Count > 0 Then
             xxx = ListView1.SelectedItems(0).Index + 1
             gp1.Text = " Edit Record No. : " & LTrim(xxx.ToString) & " "
             t1.Text = ListView1.SelectedItems(0).Text
@@ -125,7 +125,7 @@ Public Class sections
     End Sub
     Private Sub ListView1_KeyDown(ByVal sender As Object, ByVal e As System.Windows.Forms.KeyEventArgs) Handles ListView1.KeyDown
         r = ListView1.Items.Count()
-        If r > 0 Then
+        If ListView1.SelectedItems.Count > 0 Then
             t1.Text = ListView1.SelectedItems(0).Text
             t2.Text = ListView1.SelectedItems(0).SubItems(1).Text
             xxx = ListView1.SelectedItems(0).Index + 1
@@ -139,7 +139,7 @@ Public Class sections
     ''' </summary>
     Private Sub ListView1_KeyUp(ByVal sender As Object, ByVal e As System.Windows.Forms.KeyEventArgs) Handles ListView1.KeyUp
         r = ListView1.Items.Count()
-        If r > 0 Then
+        If ListView1.SelectedItems.Count > 0 Then
             t1.Text = ListView1.SelectedItems(0).Text
             t2.Text = ListView1.SelectedItems(0).SubItems(1).Text
             xxx = ListView1.SelectedItems(0).Index + 1
@@ -148,7 +148,7 @@ Public Class sections
     End Sub
     Private Sub next_rec_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles next_rec.Click
         r = ListView1.Items.Count()
-        If r > 0 Then
+        If ListView1.SelectedItems.Count > 0 Then
             xxx = ListView1.SelectedItems(0).Index
             Dim idx As Integer = xxx + 1
             ' Clamps at the last row, so Next on the final record stays there.
@@ -168,7 +168,7 @@ Public Class sections
 
     Private Sub previous_record_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles previous_record.Click
         r = ListView1.Items.Count()
-        If r > 0 Then
+        If ListView1.SelectedItems.Count > 0 Then
             xxx = ListView1.SelectedItems(0).Index
             Dim idx As Integer = xxx - 1
             If idx < 0 Then
@@ -250,7 +250,7 @@ Public Class sections
 
     Private Sub copy_all_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles copy_all.Click
         r = ListView1.Items.Count()
-        If r > 0 Then
+        If ListView1.SelectedItems.Count > 0 Then
             Dim cpya As String
             Dim cpyb As String
             ' These are captured before the loop because the loop moves the selection. Every row
@@ -270,7 +270,7 @@ Public Class sections
 
     Private Sub copyr_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles copyr.Click
         r = ListView1.Items.Count()
-        If r > 0 Then
+        If ListView1.SelectedItems.Count > 0 Then
             ' The copy buffer persists for the life of the form and can be pasted onto any later
             ' row.
             copyx = ListView1.SelectedItems(0).Text
@@ -280,10 +280,11 @@ Public Class sections
 
     Private Sub paster_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles paster.Click
         r = ListView1.Items.Count()
-        If r > 0 Then
+        If ListView1.SelectedItems.Count > 0 Then
             ListView1.SelectedItems(0).Text = copyx
             ListView1.SelectedItems(0).SubItems(1).Text = copys
-            ' Setting t2 rewrites the description that was just pasted, leaving it unchanged.
+            ' Setting t1 and t2 rewrites the record that was just pasted, leaving it unchanged.
+            t1.Text = copyx
             t2.Text = copys
             t2.Focus()
         End If

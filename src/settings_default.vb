@@ -24,9 +24,10 @@ Public Class settings_default
         Dim file As System.IO.FileInfo
         Dim len1 As Single
         f = ax & "st1"
-        ' Only st1 has its existence checked. If it is missing, the form closes before st2 or st3
-        ' are read. Each early exit leaves through the Exit button once the form is shown, because
-        ' disposing the form inside Load would make ShowDialog throw.
+        ' A missing st1 is reported as not found, and the form closes before st2 or st3 are read;
+        ' a missing st2 or st3 counts as one with no records. Each early exit leaves through the
+        ' Exit button once the form is shown, because disposing the form inside Load would make
+        ' ShowDialog throw.
         If System.IO.File.Exists(f) = False Then
             MsgBox("File not Found" & f)
             Me.BeginInvoke(New EventHandler(AddressOf exitx_Click), Me, EventArgs.Empty)
@@ -69,7 +70,7 @@ Public Class settings_default
         parser = Nothing
         f = ax & "st2"
         file = New System.IO.FileInfo(f)
-        len1 = file.Length
+        len1 = If(file.Exists, file.Length, 0)
         If len1 <= 0 Then
             MsgBox("No Records Found in File " & f, , "File Error")
             Me.BeginInvoke(New EventHandler(AddressOf exitx_Click), Me, EventArgs.Empty)
@@ -103,7 +104,7 @@ Public Class settings_default
         i = 0
         f = ax & "st3"
         file = New System.IO.FileInfo(f)
-        len1 = file.Length
+        len1 = If(file.Exists, file.Length, 0)
         If len1 <= 0 Then
             MsgBox("No Records Found in File " & f, , "File Error")
             Me.BeginInvoke(New EventHandler(AddressOf exitx_Click), Me, EventArgs.Empty)

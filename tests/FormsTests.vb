@@ -32,6 +32,13 @@ Public Class FormsTests
             Assert.Equal(3, sections)
             Forms.settings_default.Dispose()
         Next
+        For Each ext As String In {"st2", "st3"}
+            File.Move(stem & ext, stem & "away")
+            Dim title As String = Nothing
+            Assert.Equal(1, Modals.CloseEach(Sub() Forms.settings_default.ShowDialog(), Sub(f) title = f.Text, True))
+            Assert.Equal("File Error", title)
+            File.Move(stem & "away", stem & ext)
+        Next
         main.Dispose()
     End Sub
 
@@ -87,6 +94,45 @@ Public Class FormsTests
         f.Close()
         Assert.Equal("04 Finishes", f.ListView1.Items(2).Text & " " & f.ListView1.Items(2).SubItems(1).Text)
         Assert.Equal("01 Excavation and Earthwork", f.ListView1.Items(0).Text & " " & f.ListView1.Items(0).SubItems(1).Text)
+    End Sub
+
+    <Fact>
+    Public Sub ListsTakeKeysAndButtonsWithNoRowSelected()
+        Dim stem As String = Example.Open()
+        fxy = stem & "012"
+        report_bidder_A()
+        For Each f As Form In New Form() {Forms.sections, Forms.Lv1, Forms.C_Items, Forms.change_cost, Forms.Sort_Cost}
+            f.Show()
+            Dim list As ListView = CType(f.Controls.Find("ListView1", True)(0), ListView)
+            Dim rows As String() = list.Items.Cast(Of ListViewItem)().Select(Function(x) x.Text & "," & x.SubItems(1).Text).ToArray()
+            ' As a click on the blank part of the list leaves it.
+            list.SelectedItems.Clear()
+            Example.Raise(list, "OnClick", EventArgs.Empty)
+            Example.Raise(list, "OnKeyDown", New KeyEventArgs(Keys.Down))
+            Example.Raise(list, "OnKeyUp", New KeyEventArgs(Keys.Down))
+            For Each name As String In {"next_rec", "previous_record", "copyr", "paster", "copy_all"}
+                For Each b As Button In f.Controls.Find(name, True)
+                    b.PerformClick()
+                Next
+            Next
+            For Each t As TextBox In f.Controls.Find("t1", True).Concat(f.Controls.Find("t2", True))
+                t.Text = "typed"
+            Next
+            Assert.Equal(rows, list.Items.Cast(Of ListViewItem)().Select(Function(x) x.Text & "," & x.SubItems(1).Text).ToArray())
+            f.Close()
+        Next
+    End Sub
+
+    <Fact>
+    Public Sub EmptyBidderAndSectionListsOpenTheirForms()
+        Dim stem As String = Example.Open()
+        File.WriteAllText(stem & "00X", "")
+        File.WriteAllText(stem & "sec", "")
+        For Each f As Form In New Form() {Forms.R_Menu_Item, Forms.C_Menu, Forms.Menu_Item, Forms.C_Menu_Item, Forms.Lv1, Forms.sections}
+            f.Show()
+            Assert.True(f.Visible)
+            f.Close()
+        Next
     End Sub
 
     <Fact>

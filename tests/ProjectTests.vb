@@ -52,6 +52,66 @@ Public Class ProjectTests
     End Sub
 
     <Fact>
+    Public Sub CommasInNamesStayInTheirFields()
+        Dim stem As String = Example.Open()
+        Dim pe As bid_ana.projectedit = Forms.projectedit
+        pe.Show()
+        pe.a1.Text = "Smith, Jones & Co"
+        Modals.CloseEach(Sub() pe.next_page.PerformClick())
+        pe.Close()
+        pe = Forms.projectedit
+        pe.Show()
+        Assert.Equal({"Smith, Jones & Co", "BLK-A", "3"}, {pe.a1.Text, pe.a7.Text, pe.a18.Text})
+        pe.Close()
+        Dim lv As bid_ana.Lv1 = Forms.Lv1
+        lv.Show()
+        lv.t1.Text = "Alpha, Sons"
+        Modals.CloseEach(Sub() lv.ok.PerformClick())
+        lv = Forms.Lv1
+        lv.Show()
+        Assert.Equal("Alpha, Sons", lv.t1.Text)
+        lv.Close()
+        report_bidder_A()
+        Dim f As bid_ana.Sort_Cost = Forms.Sort_Cost
+        f.Show()
+        Assert.Contains("1|Alpha, Sons|01|99000", f.ListView1.Items.Cast(Of ListViewItem)().Select(Function(x) x.Text & "|" & x.SubItems(1).Text & "|" & x.SubItems(2).Text & "|" & x.SubItems(3).Text))
+        f.Close()
+    End Sub
+
+    <Fact>
+    Public Sub DatesAreReadAsMonthDayYearInADayFirstCulture()
+        Example.Open()
+        Dim culture As Globalization.CultureInfo = Threading.Thread.CurrentThread.CurrentCulture
+        Threading.Thread.CurrentThread.CurrentCulture = New Globalization.CultureInfo("en-GB")
+        Try
+            Dim f As bid_ana.projectedit = Forms.projectedit
+            f.Show()
+            Assert.Equal(New Date(2027, 12, 31), f.a10.Value.Date)
+            f.Close()
+            Forms.Lv1.Show()
+            Forms.Lv1.Close()
+            report_default()
+            Assert.Contains(" Commencement Date : 1/3/2027" & vbCrLf & " Expected Completion Date : 31/12/2027", axb)
+        Finally
+            Threading.Thread.CurrentThread.CurrentCulture = culture
+        End Try
+    End Sub
+
+    <Fact>
+    Public Sub PrintGivesItsButtonsBackAtAnySecond()
+        Example.Open()
+        Dim f As bid_ana.projectedit = Forms.projectedit
+        f.Show()
+        ' From second 54 the clock can never pass sec + 5 before the minute wraps.
+        Do Until Date.Now.Second = 54
+            Threading.Thread.Sleep(20)
+        Loop
+        Assert.Equal(1, Modals.CloseEach(Sub() f.printy.PerformClick()))
+        Assert.True(f.printy.Visible And f.next_page.Visible)
+        f.Close()
+    End Sub
+
+    <Fact>
     Public Sub BlankOrZeroAreaIsRefused()
         Example.Open()
         Dim f As bid_ana.projectedit = Forms.projectedit
