@@ -27,6 +27,8 @@ Public Class Menu_Item
     End Sub
 
     Private Sub List1_DoubleClick(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles List1.DoubleClick
+        ' An empty list has no entry to open.
+        If List1.Items.Count = 0 Then Exit Sub
         Dim axa, start As Integer
         Dim adata, axq As String
         axa = List1.SelectedIndex

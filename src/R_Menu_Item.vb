@@ -24,6 +24,8 @@ Public Class R_Menu_Item
         Me.Dispose()
     End Sub
     Private Sub List1_DoubleClick(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles List1.DoubleClick
+        ' An empty list has no entry to open.
+        If List1.Items.Count = 0 Then Exit Sub
         Dim Sx As String
         Dim index As Integer
         Dim blade As String

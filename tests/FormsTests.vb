@@ -131,6 +131,9 @@ Public Class FormsTests
         For Each f As Form In New Form() {Forms.R_Menu_Item, Forms.C_Menu, Forms.Menu_Item, Forms.C_Menu_Item, Forms.Lv1, Forms.sections}
             f.Show()
             Assert.True(f.Visible)
+            For Each list As ListBox In f.Controls.Find("List1", True)
+                Assert.Equal(0, Modals.DoubleClick(list, Nothing))
+            Next
             f.Close()
         Next
     End Sub
