@@ -121,7 +121,7 @@ Module Module8
                 ' Left drops the last three characters. For example, "proj.csv" becomes "proj.",
                 ' and bidder 2's file is "proj._2".
                 kms = "" : aa = Len(file_name) : aa = aa - 3 : ax = Left(file_name, aa)
-                kms = ax & "_" & (count3).ToString()
+                kms = ax & "_" & count3.ToString()
                 If System.IO.File.Exists(kms) = False Then
                     MsgBox("The source file does not exist!", MsgBoxStyle.Exclamation, kms)
                     ' Leaving here keeps the lines built so far in axb, but without the title
@@ -154,7 +154,7 @@ Module Module8
                     If i = 38 And count3 = 1 Then hdr = vbCrLf & " Bidders Proposed Site Organization" & vbCrLf & vbCrLf
                     If i = 49 And count3 = 1 Then hdr = vbCrLf & " Bidders Rating :" & vbCrLf & vbCrLf
 
-                    axb = axb + hdr + " < Bidder No " + count3.ToString + " > " + b(i.ToString) + " : " + Data(i - 1).ToString() + vbCrLf
+                    axb = axb + hdr + " < Bidder No " + count3.ToString + " > " + b(i) + " : " + Data(i - 1) + vbCrLf
                     ' Only the first row of each bidder file is used.
                     Exit While
                 End While

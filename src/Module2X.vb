@@ -45,7 +45,6 @@ Module Module2X
 
         Dim fname As String = ""
         Dim start As Integer
-        Dim axp As String
         Dim item_code As String
         start = SEC.IndexOf(":")
         item_code = Trim(Left(SEC, start))
@@ -68,13 +67,13 @@ Module Module2X
             End If
 
             '...Read Default File and write it to temp.txt
-            a1 = "" : a2 = "" : a3 = "" : a4 = "" : a5 = "" : a6 = "" : a6 = "" : a7 = ""
-            a7 = "" : a8 = "" : a9 = "" : a10 = "" : a11 = "" : a12 = "" : a13 = "" : a14 = "" : a15 = ""
+            a1 = "" : a2 = "" : a3 = "" : a4 = "" : a5 = "" : a6 = "" : a7 = ""
+            a8 = "" : a9 = "" : a10 = "" : a11 = "" : a12 = "" : a13 = "" : a14 = "" : a15 = ""
             a16 = "" : a17 = "" : a18 = "" : a19 = "" : a20 = ""
             parser1 = My.Computer.FileSystem.OpenTextFieldParser(fxy)
             parser1.Delimiters = delimiters
 
-            Dim p, q, s, t, u, v, w, x, y, z, a, b, c, d, r, f, g, h, j, k, l, m, n, mx As String
+            Dim p, q, s, t, u, v, w, x, y, z, a, b, c, d, r, f, g, h, j, mx As String
 
             ' Every default row and item row needs 20 fields, or the Data indexing fails.
             Do While Not parser1.EndOfData
@@ -114,8 +113,8 @@ Module Module2X
                 Loop
                 parser2.Close()
                 parser2.Dispose()
-                a1 = "" : a2 = "" : a3 = "" : a4 = "" : a5 = "" : a6 = "" : a6 = "" : a7 = ""
-                a7 = "" : a8 = "" : a9 = "" : a10 = "" : a11 = "" : a12 = "" : a13 = "" : a14 = "" : a15 = ""
+                a1 = "" : a2 = "" : a3 = "" : a4 = "" : a5 = "" : a6 = "" : a7 = ""
+                a8 = "" : a9 = "" : a10 = "" : a11 = "" : a12 = "" : a13 = "" : a14 = "" : a15 = ""
                 a16 = "" : a17 = "" : a18 = "" : a19 = "" : a20 = ""
             Loop
             parser1.Close()

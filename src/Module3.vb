@@ -24,12 +24,9 @@ Module Module3
         axbx = " Sectional and Total Cost of Standard Tender" & vbCrLf
         Dim adx As String
         Dim bdx As String
-        Dim cdx As Single
         Dim xdx As Single
         Dim adate As Date
         Dim bdate As Date
-        Dim zdx As DateTime
-        Dim tempx As DateTime
         Dim yx As String
         Dim addx As Single
         Dim dash, smm As String
@@ -71,11 +68,9 @@ Module Module3
         '...now time correction to remove hrs
         bdate = Date.Parse(a9, Globalization.CultureInfo.InvariantCulture)
         adate = Date.Parse(a10, Globalization.CultureInfo.InvariantCulture)
-        zdx = CDate(bdate)
-        tempx = CDate(adate)
 
-        a9 = zdx.Day.ToString & "/" & zdx.Month.ToString & "/" & zdx.Year.ToString
-        a10 = tempx.Day.ToString & "/" & tempx.Month.ToString & "/" & tempx.Year.ToString
+        a9 = bdate.Day.ToString & "/" & bdate.Month.ToString & "/" & bdate.Year.ToString
+        a10 = adate.Day.ToString & "/" & adate.Month.ToString & "/" & adate.Year.ToString
 
         tit = tit & " Organization : " & a1 & vbCrLf
         tit = tit & " Nature of Work (1) : " & a2 & vbCrLf

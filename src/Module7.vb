@@ -251,7 +251,7 @@ Module Module7
                     ' rounded to 2 places in Single before comparing.
                     If c14 = b14 And CSng(Val(b19)) > 0 And Math.Round(CSng(Val(c19)), 2) >= Math.Round(CSng(Val(b19)) * p11, 2) Then
                         axa = " Item No. " & b14 & " : " & b5 & vbCrLf
-                        axa = axa & " Standard Cost of Item No. " & b14 & " = " & Math.Round(Val(b19), 2).ToString & ""
+                        axa = axa & " Standard Cost of Item No. " & b14 & " = " & Math.Round(Val(b19), 2).ToString
 
                         axb = axb & axa & vbCrLf
                         axa = " Cost of Item No. " & c14 & " For Bidder no. " & Trim(counter.ToString) & " = " & Math.Round(Val(c19), 2).ToString & " : ###"
@@ -262,7 +262,7 @@ Module Module7
                         Exit While
                     ElseIf c14 = b14 And CSng(Val(b19)) > 0 And Math.Round(CSng(Val(c19)), 2) <= Math.Round(CSng(Val(b19)) * p22, 2) Then
                         axa = " Item No. " & b14 & " : " & b5 & vbCrLf
-                        axa = axa & " Standard Cost of Item No. " & b14 & " = " & Math.Round(Val(b19), 2).ToString & ""
+                        axa = axa & " Standard Cost of Item No. " & b14 & " = " & Math.Round(Val(b19), 2).ToString
 
                         axb = axb & axa & vbCrLf
                         axa = " Cost of Item No. " & c14 & " For Bidder no. " & Trim(counter.ToString) & " = " & Math.Round(Val(c19), 2).ToString & " : $$$"

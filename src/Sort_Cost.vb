@@ -67,7 +67,7 @@ Public Class Sort_Cost
             x = 0
         End If
         ListView1.Items(x).Selected = True
-        gp1.Text = " Record No. : " & LTrim(((x + 1)).ToString) & " of " & Trim(r.ToString)
+        gp1.Text = " Record No. : " & LTrim((x + 1).ToString) & " of " & Trim(r.ToString)
     End Sub
 
     Private Sub clearx_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles clearx.Click
@@ -94,7 +94,7 @@ Public Class Sort_Cost
     Private Sub lastx_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles lastx.Click
         r = ListView1.Items.Count
         If r <= 0 Then Exit Sub
-        ListView1.Items((r - 1)).Selected = True
+        ListView1.Items(r - 1).Selected = True
         gp1.Text = " Record No. : " & LTrim(r.ToString) & " of " & Trim(r.ToString)
         ListView1.Focus()
         ListView1.EnsureVisible(r - 1)

@@ -152,7 +152,7 @@ Public Class C_Items
             ListView1.SelectedItems(0).SubItems(2).Text = LTrim(t3.Text)
             ListView1.SelectedItems(0).SubItems(3).Text = LTrim(t4.Text)
             ListView1.SelectedItems(0).SubItems(4).Text = LTrim(t5.Text)
-            gp1.Text = " Record No. : " + "1" + " of " + Trim((r.ToString))
+            gp1.Text = " Record No. : " + "1" + " of " + Trim(r.ToString)
             ListView1.Focus()
             ListView1.EnsureVisible(0)
         End If
@@ -201,7 +201,7 @@ Public Class C_Items
             ListView1.SelectedItems(0).SubItems(2).Text = LTrim(t3.Text)
             ListView1.SelectedItems(0).SubItems(3).Text = LTrim(t4.Text)
             ListView1.SelectedItems(0).SubItems(4).Text = LTrim(t5.Text)
-            gp1.Text = " Record No. : " + LTrim((xxd).ToString) + " of " + Trim(r.ToString)
+            gp1.Text = " Record No. : " + LTrim(xxd.ToString) + " of " + Trim(r.ToString)
             ListView1.Focus()
             ListView1.EnsureVisible(xxd - 1)
         End If
@@ -221,7 +221,7 @@ Public Class C_Items
                 ListView1.SelectedItems(0).SubItems(4).Text = a5
             Next
             t5.Text = a5
-            gp1.Text = " Record No. : " + LTrim((r.ToString)) + " of " + Trim(r.ToString)
+            gp1.Text = " Record No. : " + LTrim(r.ToString) + " of " + Trim(r.ToString)
             ListView1.Items(r - 1).Selected = True
             t1.Text = ListView1.SelectedItems(0).Text
             ListView1.Focus()

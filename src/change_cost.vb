@@ -84,7 +84,7 @@ Public Class change_cost
         r = ListView1.Items.Count
         If r > 0 Then
             ListView1.Items(r - 1).Selected = True
-            gp1.Text = " Record No. : " + LTrim((r).ToString) + " of " + Trim(r.ToString)
+            gp1.Text = " Record No. : " + LTrim(r.ToString) + " of " + Trim(r.ToString)
             ListView1.Focus()
             ListView1.EnsureVisible(r - 1)
         End If
@@ -104,7 +104,7 @@ Public Class change_cost
                 ax = 1
             End If
             ListView1.Items(ax - 1).Selected = True
-            gp1.Text = " Record No. : " + LTrim((ax).ToString) + " of " + Trim(r.ToString)
+            gp1.Text = " Record No. : " + LTrim(ax.ToString) + " of " + Trim(r.ToString)
             ListView1.Focus()
             ListView1.EnsureVisible(ax - 1)
         End If

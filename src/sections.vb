@@ -159,8 +159,8 @@ Public Class sections
             t1.Text = ListView1.SelectedItems(0).Text
             t2.Text = ListView1.SelectedItems(0).SubItems(1).Text
             ' Stores the record with its leading spaces stripped each time it is visited.
-            ListView1.SelectedItems(0).Text = LTrim((t1.Text))
-            ListView1.SelectedItems(0).SubItems(1).Text = LTrim((t2.Text))
+            ListView1.SelectedItems(0).Text = LTrim(t1.Text)
+            ListView1.SelectedItems(0).SubItems(1).Text = LTrim(t2.Text)
             gp1.Text = " Edit Record No. : " & LTrim((idx + 1).ToString) & " "
             t1.Focus()
         End If
@@ -177,8 +177,8 @@ Public Class sections
             ListView1.Items(idx).Selected = True
             t1.Text = ListView1.SelectedItems(0).Text
             t2.Text = ListView1.SelectedItems(0).SubItems(1).Text
-            ListView1.SelectedItems(0).Text = LTrim((t1.Text))
-            ListView1.SelectedItems(0).SubItems(1).Text = LTrim((t2.Text))
+            ListView1.SelectedItems(0).Text = LTrim(t1.Text)
+            ListView1.SelectedItems(0).SubItems(1).Text = LTrim(t2.Text)
             t1.Focus()
             gp1.Text = " Edit Record No. : " & LTrim((idx + 1).ToString) & " "
         End If
@@ -204,8 +204,8 @@ Public Class sections
             ListView1.Items(0).Selected = True
             t1.Text = ListView1.SelectedItems(0).Text
             t2.Text = ListView1.SelectedItems(0).SubItems(1).Text
-            ListView1.SelectedItems(0).Text = LTrim((t1.Text))
-            ListView1.SelectedItems(0).SubItems(1).Text = LTrim((t2.Text))
+            ListView1.SelectedItems(0).Text = LTrim(t1.Text)
+            ListView1.SelectedItems(0).SubItems(1).Text = LTrim(t2.Text)
             t1.Focus()
             gp1.Text = " Edit Record No. : 1 "
         End If
@@ -217,10 +217,10 @@ Public Class sections
             ListView1.Items(r - 1).Selected = True
             t1.Text = ListView1.SelectedItems(0).Text
             t2.Text = ListView1.SelectedItems(0).SubItems(1).Text
-            ListView1.SelectedItems(0).Text = LTrim((t1.Text))
-            ListView1.SelectedItems(0).SubItems(1).Text = LTrim((t2.Text))
+            ListView1.SelectedItems(0).Text = LTrim(t1.Text)
+            ListView1.SelectedItems(0).SubItems(1).Text = LTrim(t2.Text)
             t1.Focus()
-            gp1.Text = " Edit Record No. : " & LTrim((r.ToString)) & "  "
+            gp1.Text = " Edit Record No. : " & LTrim(r.ToString) & "  "
         End If
     End Sub
 
@@ -241,10 +241,10 @@ Public Class sections
             ListView1.Items(recNo - 1).Selected = True
             t1.Text = ListView1.SelectedItems(0).Text
             t2.Text = ListView1.SelectedItems(0).SubItems(1).Text
-            ListView1.SelectedItems(0).Text = LTrim((t1.Text))
-            ListView1.SelectedItems(0).SubItems(1).Text = LTrim((t2.Text))
+            ListView1.SelectedItems(0).Text = LTrim(t1.Text)
+            ListView1.SelectedItems(0).SubItems(1).Text = LTrim(t2.Text)
             t1.Focus()
-            gp1.Text = " Record No. : " & LTrim((recNo.ToString)) & "  "
+            gp1.Text = " Record No. : " & LTrim(recNo.ToString) & "  "
         End If
     End Sub
 
@@ -264,7 +264,7 @@ Public Class sections
             Next
             t1.Text = cpya
             t2.Text = cpyb
-            gp1.Text = " Record No. : " & LTrim((r.ToString)) & "  "
+            gp1.Text = " Record No. : " & LTrim(r.ToString) & "  "
         End If
     End Sub
 
@@ -314,7 +314,7 @@ Public Class sections
                 t2.Text = ListView1.SelectedItems(0).SubItems(1).Text
                 r = ListView1.Items.Count
                 xxx = ListView1.SelectedItems(0).Index + 1
-                gp1.Text = " Record No. : " & LTrim((xxx.ToString)) & " of " & Trim((r.ToString))
+                gp1.Text = " Record No. : " & LTrim(xxx.ToString) & " of " & Trim(r.ToString)
             End If
         End If
         ListView1.Focus()
@@ -336,14 +336,14 @@ Public Class sections
     Private Sub helpme_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles helpme.Click
         Dim msg1 As String, msg2 As String, msg3 As String, msg4 As String, msg5 As String
         Dim msg6 As String, msg7 As String, msg8 As String, msg9 As String
-        msg1 = "1. Section Name Should not be repeated." & Chr(13) & Chr(10)
-        msg2 = "2. Do not Repeat Description, to avoid Confusion." & Chr(13) & Chr(10)
-        msg3 = "3. Use Add Button to Append Record." & Chr(13) & Chr(10)
-        msg4 = "4. A User can Delete all Sections & Add New Ones." & Chr(13) & Chr(10)
-        msg5 = "5. We have given Default Sections usually used" & Chr(13) & Chr(10)
-        msg6 = "   in Civil Engineering Construction." & Chr(13) & Chr(10)
-        msg7 = "6. The Material Sections shall be used, if Material" & Chr(13) & Chr(10)
-        msg8 = "   is Supplied by Client OR Materials required for" & Chr(13) & Chr(10)
+        msg1 = "1. Section Name Should not be repeated." & vbCrLf
+        msg2 = "2. Do not Repeat Description, to avoid Confusion." & vbCrLf
+        msg3 = "3. Use Add Button to Append Record." & vbCrLf
+        msg4 = "4. A User can Delete all Sections & Add New Ones." & vbCrLf
+        msg5 = "5. We have given Default Sections usually used" & vbCrLf
+        msg6 = "   in Civil Engineering Construction." & vbCrLf
+        msg7 = "6. The Material Sections shall be used, if Material" & vbCrLf
+        msg8 = "   is Supplied by Client OR Materials required for" & vbCrLf
         msg9 = "   Purchase are to be Compared / Analyzed."
         MsgBox(msg1 & msg2 & msg3 & msg4 & msg5 & msg6 & msg7 & msg8 & msg9, MsgBoxStyle.OkOnly, "Please Note:")
         ListView1.Focus()
