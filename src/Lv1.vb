@@ -20,14 +20,14 @@ Public Class Lv1
         End If
         fname.Text = "File Name : " & file_name
         fdate.Text = "Date : " & Format(Date.Today, "dd MMMM yyyy")
-        Dim fx As Microsoft.VisualBasic.FileIO.TextFieldParser
-        fx = My.Computer.FileSystem.OpenTextFieldParser(file_name)
-        fx.Delimiters = New String() {","}
+        Dim parser As Microsoft.VisualBasic.FileIO.TextFieldParser
+        parser = My.Computer.FileSystem.OpenTextFieldParser(file_name)
+        parser.Delimiters = New String() {","}
         Dim currentRow As String()
         ' Every row overwrites a1 to a18, so only the last row's values are kept. Each row needs
         ' at least 18 fields, or indexing fails.
-        While Not fx.EndOfData
-            currentRow = fx.ReadFields()
+        While Not parser.EndOfData
+            currentRow = parser.ReadFields()
             a1 = currentRow(0)
             a2 = currentRow(1)
             a3 = currentRow(2)
@@ -48,8 +48,8 @@ Public Class Lv1
             a17 = currentRow(16)
             a18 = currentRow(17)
         End While
-        fx.Close()
-        fx = Nothing
+        parser.Close()
+        parser = Nothing
         Dim lxx As Integer
         ' The companion path drops the last three characters and appends "00X". For example,
         ' "proj.dat" has length 8, so 8 - 3 = 5 gives "proj." and then "proj.00X".
@@ -60,19 +60,19 @@ Public Class Lv1
         ffx = ffx & "00X"
         ' An existing companion file decides the rows shown, and the count in a18 is ignored.
         If System.IO.File.Exists(ffx) Then
-            fx = My.Computer.FileSystem.OpenTextFieldParser(ffx)
-            fx.Delimiters = New String() {","}
+            parser = My.Computer.FileSystem.OpenTextFieldParser(ffx)
+            parser.Delimiters = New String() {","}
             Dim cuXX As String()
-            While Not fx.EndOfData
-                cuXX = fx.ReadFields()
+            While Not parser.EndOfData
+                cuXX = parser.ReadFields()
                 a1 = cuXX(0)
                 a2 = cuXX(1)
                 Litem = ListView1.Items.Add("Contractor No. " & a1)
                 Litem.SubItems.Add(a2)
 
             End While
-            fx.Close()
-            fx = Nothing
+            parser.Close()
+            parser = Nothing
         Else
             For k As Integer = 1 To Val(a18)
                 Litem = ListView1.Items.Add("Contractor No. " & k.ToString)
@@ -248,24 +248,24 @@ Public Class Lv1
     Private Sub gotorecord_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles gotorecord.Click
         r = ListView1.Items.Count
         If r > 0 Then
-            Dim a1 As String
-            Dim nc As Integer
-            a1 = InputBox("Enter Record Number", "GO To Record Number", r.ToString)
+            Dim answer As String
+            Dim recNo As Integer
+            answer = InputBox("Enter Record Number", "GO To Record Number", r.ToString)
             ' Val gives 0 for text that is not a number and for Cancel, which selects record 1. A
             ' number above the count selects the last record. For example, with 5 rows, "9"
             ' selects record 5.
-            nc = Val(a1)
-            If nc > r Then
-                nc = r
+            recNo = Val(answer)
+            If recNo > r Then
+                recNo = r
             End If
-            If nc <= 0 Then
-                nc = 1
+            If recNo <= 0 Then
+                recNo = 1
             End If
-            ListView1.Items(nc - 1).Selected = True
+            ListView1.Items(recNo - 1).Selected = True
             t1.Text = ListView1.SelectedItems(0).SubItems(1).Text
             ListView1.SelectedItems(0).SubItems(1).Text = LTrim(t1.Text)
             t1.Focus()
-            gp1.Text = " Record No. : " & LTrim(nc.ToString) & "  "
+            gp1.Text = " Record No. : " & LTrim(recNo.ToString) & "  "
         End If
     End Sub
 

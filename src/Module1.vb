@@ -123,7 +123,7 @@ Module Module1
     End Sub
 
     ''' <summary>
-    ''' One page of a printout in the shape of sections.PrintDoument1_PrintPage: from Y = 100 the
+    ''' One page of a printout in the shape of sections.PrintDocument1_PrintPage: from Y = 100 the
     ''' heading lines (the first large), wrapped at the right margin, the column headings of lv in
     ''' bold, then the rows of lv and the foot lines from itm on, each cell at its X, and
     ''' "Page No. : pn" at the foot of the page. A column hidden on screen (width 0) is left out.

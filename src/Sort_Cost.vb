@@ -43,31 +43,31 @@ Public Class Sort_Cost
     End Sub
 
     Private Sub next_rec_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles next_rec.Click
-        Dim x As Integer
+        Dim idx As Integer
         r = ListView1.Items.Count
         If ListView1.SelectedItems.Count = 0 Then Exit Sub
         xxx = ListView1.SelectedItems(0).Index
-        x = xxx + 1
+        idx = xxx + 1
         ' Next stops at the last row instead of wrapping around.
-        If x > r - 1 Then
-            x = r - 1
+        If idx > r - 1 Then
+            idx = r - 1
         End If
-        ListView1.Items(x).Selected = True
-        gp1.Text = " Record No. : " & LTrim((x + 1).ToString) & " of " & Trim(r.ToString)
+        ListView1.Items(idx).Selected = True
+        gp1.Text = " Record No. : " & LTrim((idx + 1).ToString) & " of " & Trim(r.ToString)
     End Sub
 
     Private Sub previous_record_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles previous_record.Click
-        Dim x As Integer
+        Dim idx As Integer
         r = ListView1.Items.Count
         If ListView1.SelectedItems.Count = 0 Then Exit Sub
         xxx = ListView1.SelectedItems(0).Index
-        x = xxx - 1
+        idx = xxx - 1
         ' Prev stops at the first row.
-        If x < 0 Then
-            x = 0
+        If idx < 0 Then
+            idx = 0
         End If
-        ListView1.Items(x).Selected = True
-        gp1.Text = " Record No. : " & LTrim((x + 1).ToString) & " of " & Trim(r.ToString)
+        ListView1.Items(idx).Selected = True
+        gp1.Text = " Record No. : " & LTrim((idx + 1).ToString) & " of " & Trim(r.ToString)
     End Sub
 
     Private Sub clearx_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles clearx.Click
@@ -101,22 +101,21 @@ Public Class Sort_Cost
     End Sub
 
     Private Sub gotorecord_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles gotorecord.Click
-        Dim a As String
-        Dim x, y As Integer
+        Dim answer As String
+        Dim recNo As Integer
         r = ListView1.Items.Count
         If r <= 0 Then Exit Sub
-        x = r
-        a = InputBox("Enter Record Number", "GO To Record Number", r.ToString)
+        answer = InputBox("Enter Record Number", "GO To Record Number", r.ToString)
         ' Val reads only the leading number. For example, "7abc" gives 7, while empty or cancelled
         ' input gives 0, which is then clamped to record 1. Values above the count go to the last
         ' record.
-        y = CInt(Val(a))
-        If y > x Then y = x
-        If y <= 0 Then y = 1
-        ListView1.Items(y - 1).Selected = True
-        gp1.Text = " Record No. : " & LTrim(y.ToString) & " of " & Trim(x.ToString)
+        recNo = CInt(Val(answer))
+        If recNo > r Then recNo = r
+        If recNo <= 0 Then recNo = 1
+        ListView1.Items(recNo - 1).Selected = True
+        gp1.Text = " Record No. : " & LTrim(recNo.ToString) & " of " & Trim(r.ToString)
         ListView1.Focus()
-        ListView1.EnsureVisible(y - 1)
+        ListView1.EnsureVisible(recNo - 1)
     End Sub
 
     Private Sub Sort_Cost_Load(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles MyBase.Load
@@ -264,16 +263,16 @@ Public Class Sort_Cost
     End Sub
 
     Private Sub helpme_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles helpme.Click
-        Dim a1, a2, a3, a4, a5, a6, a7, a8 As String
-        a1 = "* Click Column Header to Sort Cost in A/D Order." & vbCrLf
-        a2 = "* Any other Column can be sorted similarly." & vbCrLf
-        a3 = "  ### Indicates Cost Greater than Standard cost," & vbCrLf
-        a4 = "  by % amount selected in Settings Option." & vbCrLf
-        a5 = "  $$$ Indicates Cost Less than Standard cost," & vbCrLf
-        a6 = "  by % amount selected in Settings Option." & vbCrLf
-        a7 = "* Remove Button Deletes selected Row." & vbCrLf
-        a8 = "* Clear Remark removes *** and $$$ markers." & vbCrLf
-        MsgBox(a1 & a2 & a3 & a4 & a5 & a6 & a7 & a8, MsgBoxStyle.OkOnly, "Please Note:")
+        Dim msg1, msg2, msg3, msg4, msg5, msg6, msg7, msg8 As String
+        msg1 = "* Click Column Header to Sort Cost in A/D Order." & vbCrLf
+        msg2 = "* Any other Column can be sorted similarly." & vbCrLf
+        msg3 = "  ### Indicates Cost Greater than Standard cost," & vbCrLf
+        msg4 = "  by % amount selected in Settings Option." & vbCrLf
+        msg5 = "  $$$ Indicates Cost Less than Standard cost," & vbCrLf
+        msg6 = "  by % amount selected in Settings Option." & vbCrLf
+        msg7 = "* Remove Button Deletes selected Row." & vbCrLf
+        msg8 = "* Clear Remark removes *** and $$$ markers." & vbCrLf
+        MsgBox(msg1 & msg2 & msg3 & msg4 & msg5 & msg6 & msg7 & msg8, MsgBoxStyle.OkOnly, "Please Note:")
         ListView1.Focus()
 
     End Sub
@@ -299,7 +298,7 @@ Public Class Sort_Cost
     Private Sub removerec_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles removerec.Click
         r = ListView1.Items.Count
         If r > 0 Then
-            Dim x As Integer
+            Dim idx As Integer
             If ListView1.SelectedItems.Count > 0 Then
                 xxx = ListView1.SelectedItems.Item(0).Index
                 ListView1.Items.Remove(ListView1.SelectedItems.Item(0))
@@ -308,13 +307,12 @@ Public Class Sort_Cost
             If r = 0 Then Exit Sub
             ' After a removal, the row before the removed one is selected. Removing the first row
             ' selects the new first row.
-            x = xxx - 1
-            If x < 0 Then
-                x = 0
+            idx = xxx - 1
+            If idx < 0 Then
+                idx = 0
             End If
-            If x < 0 Then
-            Else
-                ListView1.Items(x).Selected = True
+            If idx >= 0 Then
+                ListView1.Items(idx).Selected = True
                 r = ListView1.Items.Count
                 xxx = ListView1.SelectedItems(0).Index + 1
                 gp1.Text = " Record No. : " & LTrim(xxx.ToString) & " of " & Trim(r.ToString)

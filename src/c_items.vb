@@ -181,16 +181,16 @@ Public Class C_Items
     Private Sub gotorecord_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles gotorecord.Click
         r = ListView1.Items.Count
         If (r > 0) Then
-            Dim q As String = ""
-            Dim xxd As Integer = 0
-            q = InputBox("Enter Record Number", "GO To Record Number", r.ToString, -1, -1)
+            Dim answer As String = ""
+            Dim recNo As Integer = 0
+            answer = InputBox("Enter Record Number", "GO To Record Number", r.ToString, -1, -1)
             ' Val keeps only the leading number, and the result is clamped to 1..r. With 120 rows,
             ' "7x" goes to row 7, "500" goes to row 120, and "0" goes to row 1. Cancelling returns
             ' "", which gives 0 and so also goes to row 1.
-            xxd = Val(q)
-            If (xxd > r) Then xxd = r
-            If (xxd <= 0) Then xxd = 1
-            ListView1.Items(xxd - 1).Selected = True
+            recNo = Val(answer)
+            If (recNo > r) Then recNo = r
+            If (recNo <= 0) Then recNo = 1
+            ListView1.Items(recNo - 1).Selected = True
             t1.Text = ListView1.SelectedItems(0).Text
             t2.Text = ListView1.SelectedItems(0).SubItems(1).Text
             t3.Text = ListView1.SelectedItems(0).SubItems(2).Text
@@ -201,9 +201,9 @@ Public Class C_Items
             ListView1.SelectedItems(0).SubItems(2).Text = LTrim(t3.Text)
             ListView1.SelectedItems(0).SubItems(3).Text = LTrim(t4.Text)
             ListView1.SelectedItems(0).SubItems(4).Text = LTrim(t5.Text)
-            gp1.Text = " Record No. : " + LTrim(xxd.ToString) + " of " + Trim(r.ToString)
+            gp1.Text = " Record No. : " + LTrim(recNo.ToString) + " of " + Trim(r.ToString)
             ListView1.Focus()
-            ListView1.EnsureVisible(xxd - 1)
+            ListView1.EnsureVisible(recNo - 1)
         End If
 
     End Sub

@@ -92,21 +92,21 @@ Public Class change_cost
     Private Sub gotorecord_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles gotorecord.Click
         r = ListView1.Items.Count
         If r > 0 Then
-            Dim aa As String = InputBox("Enter Record Number", "GO To Record Number", r.ToString)
+            Dim answer As String = InputBox("Enter Record Number", "GO To Record Number", r.ToString)
             ' Val reads the leading digits only, e.g. "7x" gives 7. Empty or non-numeric input,
             ' including Cancel, gives 0, which becomes row 1. A number above the count becomes the
             ' last row.
-            Dim ax As Integer = CInt(Val(aa))
-            If ax > r Then
-                ax = r
+            Dim recNo As Integer = CInt(Val(answer))
+            If recNo > r Then
+                recNo = r
             End If
-            If ax <= 0 Then
-                ax = 1
+            If recNo <= 0 Then
+                recNo = 1
             End If
-            ListView1.Items(ax - 1).Selected = True
-            gp1.Text = " Record No. : " + LTrim(ax.ToString) + " of " + Trim(r.ToString)
+            ListView1.Items(recNo - 1).Selected = True
+            gp1.Text = " Record No. : " + LTrim(recNo.ToString) + " of " + Trim(r.ToString)
             ListView1.Focus()
-            ListView1.EnsureVisible(ax - 1)
+            ListView1.EnsureVisible(recNo - 1)
         End If
     End Sub
     Private Sub change_cost_Load(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles MyBase.Load
@@ -335,12 +335,12 @@ Public Class change_cost
     End Sub
 
     Private Sub helpme_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles helpme.Click
-        Dim ax1 As String = "* Selected Sectional Cost Increased or Decreased," + vbCrLf
-        Dim ax2 As String = "  by amount selected in Settings Option." + vbCrLf
-        Dim ax3 As String = "* Click Column Header to Sort Cost in A/D Order." + vbCrLf
-        Dim ax4 As String = "* Any other Column can be sorted similarly." + vbCrLf
-        Dim ax5 As String = "* Remove Button Deletes selected Row." + vbCrLf
-        MsgBox(ax1 + ax2 + ax3 + ax4 + ax5, , "Please Note:")
+        Dim msg1 As String = "* Selected Sectional Cost Increased or Decreased," + vbCrLf
+        Dim msg2 As String = "  by amount selected in Settings Option." + vbCrLf
+        Dim msg3 As String = "* Click Column Header to Sort Cost in A/D Order." + vbCrLf
+        Dim msg4 As String = "* Any other Column can be sorted similarly." + vbCrLf
+        Dim msg5 As String = "* Remove Button Deletes selected Row." + vbCrLf
+        MsgBox(msg1 + msg2 + msg3 + msg4 + msg5, , "Please Note:")
         ListView1.Focus()
     End Sub
     Private Sub printx_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles printx.Click
@@ -428,15 +428,15 @@ Public Class change_cost
             If r = 0 Then
                 Exit Sub
             End If
-            Dim ax As Integer
+            Dim idx As Integer
             ' After a removal, the row above the removed one is selected, or the new first row if
             ' the first row was removed.
-            ax = xxx - 1
-            If ax < 0 Then
-                ax = 0
+            idx = xxx - 1
+            If idx < 0 Then
+                idx = 0
             End If
-            If ax >= 0 Then
-                ListView1.Items(ax).Selected = True
+            If idx >= 0 Then
+                ListView1.Items(idx).Selected = True
                 r = ListView1.Items.Count
                 xxx = ListView1.SelectedItems(0).Index + 1
                 gp1.Text = " Record No. : " + LTrim(xxx.ToString) + " of " + Trim(r.ToString)

@@ -179,19 +179,19 @@ Public Class rating
     End Sub
 
     Private Sub Button1_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Button1.Click
-        Dim aa, bb, cc As String
-        Dim dd, ff, gg As String
-        Dim hh As String
-        aa = "* Total Rating Marks given to a shall not > 100.0" & vbCrLf
-        bb = "* A Healthy Financial Parameters reflect Financial" & vbCrLf
-        cc = "  Capability & Competence of its Top Management." & vbCrLf
+        Dim msg1, msg2, msg3 As String
+        Dim msg4, msg5, msg6 As String
+        Dim msg7 As String
+        msg1 = "* Total Rating Marks given to a shall not > 100.0" & vbCrLf
+        msg2 = "* A Healthy Financial Parameters reflect Financial" & vbCrLf
+        msg3 = "  Capability & Competence of its Top Management." & vbCrLf
 
-        dd = "* Basic Labour & Material Rates are helpful in" & vbCrLf
-        ff = "  Rate Analysis & in deciding Day Works Rate." & vbCrLf
-        gg = "* Equipment Schedule, Supervisory & Labour Strength" & vbCrLf
-        hh = "  at site Reflects Commitment to Schedule & QA / QC." & vbCrLf
+        msg4 = "* Basic Labour & Material Rates are helpful in" & vbCrLf
+        msg5 = "  Rate Analysis & in deciding Day Works Rate." & vbCrLf
+        msg6 = "* Equipment Schedule, Supervisory & Labour Strength" & vbCrLf
+        msg7 = "  at site Reflects Commitment to Schedule & QA / QC." & vbCrLf
 
-        MsgBox(aa & bb & cc & dd & ff & gg & hh, MsgBoxStyle.OkOnly, "Please Note:")
+        MsgBox(msg1 & msg2 & msg3 & msg4 & msg5 & msg6 & msg7, MsgBoxStyle.OkOnly, "Please Note:")
         ' Returns focus to the form once the message box closes.
         Me.Focus()
 

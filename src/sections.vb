@@ -356,7 +356,7 @@ Public Class sections
         print_doc(PrintDialog1, PrintDocument1)
     End Sub
 
-    Private Sub PrintDoument1_PrintPage(ByVal sender As System.Object, _
+    Private Sub PrintDocument1_PrintPage(ByVal sender As System.Object, _
     ByVal e As System.Drawing.Printing.PrintPageEventArgs) Handles PrintDocument1.PrintPage
         ' itm and pn are fields, so the row position and page number carry from one PrintPage call
         ' to the next. They are not reset here.
