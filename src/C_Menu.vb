@@ -30,11 +30,9 @@ Public Class C_Menu
     Private Sub List1_DoubleClick(ByVal sender As Object, ByVal e As System.EventArgs) Handles List1.DoubleClick
         ' An empty list has no entry to open.
         If List1.Items.Count = 0 Then Exit Sub
-        Dim Index As Integer
         Dim Section As String
         Dim Text As String
 
-        Index = List1.SelectedIndex
         Text = List1.Text
         axd = Text
         counter = Text.IndexOf(":")

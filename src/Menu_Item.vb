@@ -29,19 +29,19 @@ Public Class Menu_Item
     Private Sub List1_DoubleClick(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles List1.DoubleClick
         ' An empty list has no entry to open.
         If List1.Items.Count = 0 Then Exit Sub
-        Dim axa, start As Integer
-        Dim adata, axq As String
-        axa = List1.SelectedIndex
-        adata = List1.Text
+        Dim Position As Integer
+        Dim Section As String
+        Dim Text As String
+        Text = List1.Text
 
-        start = adata.IndexOf(":")
-        axq = Trim(Strings.Left(adata, start))
+        Position = Text.IndexOf(":")
+        Section = Trim(Strings.Left(Text, Position))
         aa = Len(file_name)
         aa = aa - 3
         ax = Strings.Left(file_name, aa)
         ' Item file is the stem plus the code, e.g. "job." and "03" give "job.03".
-        fxy = ax & axq
-        SEC = adata
+        fxy = ax & Section
+        SEC = Text
 
         If Not IO.File.Exists(fxy) Then
             MsgBox("Item File not Found : " & fxy)

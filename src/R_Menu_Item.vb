@@ -26,16 +26,14 @@ Public Class R_Menu_Item
     Private Sub List1_DoubleClick(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles List1.DoubleClick
         ' An empty list has no entry to open.
         If List1.Items.Count = 0 Then Exit Sub
-        Dim Sx As String
-        Dim index As Integer
-        Dim blade As String
-        index = List1.SelectedIndex
+        Dim Section As String
+        Dim Text As String
         axd = List1.Text
-        Sx = axd
+        Text = axd
         ' counter takes the bidder number before the first colon, e.g. "12 : name" gives 12.
-        counter = Sx.IndexOf(":")
-        blade = Trim(Strings.Left(Sx, counter))
-        counter = Val(blade)
+        counter = Text.IndexOf(":")
+        Section = Trim(Strings.Left(Text, counter))
+        counter = Val(Section)
 
         If report_counter = 2 Then
             Me.Visible = False
