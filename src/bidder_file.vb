@@ -23,10 +23,7 @@ Public Class bidder_file
         Me.Dispose()
     End Sub
 
-    ''' <summary>
-    ''' This handles the t2x button, not the t2 text box.
-    ''' </summary>
-    Private Sub t2_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles t2x.Click
+    Private Sub t2x_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles t2x.Click
         Me.OpenFileDialog1.Title = "Open Existing Bidder's File"
         Me.OpenFileDialog1.Filter = "Bid Analysis Files|*.bid"
         Me.OpenFileDialog1.FilterIndex = 1

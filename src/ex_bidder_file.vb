@@ -20,10 +20,7 @@ Public Class ex_bidder_file
         Me.Dispose()
     End Sub
 
-    ''' <summary>
-    ''' Despite its name, this handles the t2x button, not the t2 text box.
-    ''' </summary>
-    Private Sub t2_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles t2x.Click
+    Private Sub t2x_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles t2x.Click
         Me.SaveFileDialog1.Title = "Create Bidder's File"
         Me.SaveFileDialog1.Filter = "Bid Analysis Files|*.bid"
         Me.SaveFileDialog1.FilterIndex = 1
@@ -56,8 +53,6 @@ Public Class ex_bidder_file
 
     Private Sub Button2_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Button2.Click
         Dim line1, line2, line3, line4, line5, line6, line7, line8, line9, line10, line11, line12, line13, line14, line15, line16, line17 As String
-        ' occ(17) holds 18 strings, indexes 0 to 17, one per line below.
-        Dim occ(17) As String
 
         ' Each line ends with vbCrLf, so the message box shows them as separate lines.
         line1 = "* Exporting & Importing of Bidder's File are" & vbCrLf
@@ -79,25 +74,7 @@ Public Class ex_bidder_file
         line17 = "* Delete Any Rates from Bidders File in Order" & vbCrLf
         Dim line18 As String = "  to Avoid Giving any Hint to the Bidder." & vbCrLf
 
-        occ(0) = line1
-        occ(1) = line2
-        occ(2) = line3
-        occ(3) = line4
-        occ(4) = line5
-        occ(5) = line6
-        occ(6) = line7
-        occ(7) = line8
-        occ(8) = line9
-        occ(9) = line10
-        occ(10) = line11
-        occ(11) = line12
-        occ(12) = line13
-        occ(13) = line14
-        occ(14) = line15
-        occ(15) = line16
-        occ(16) = line17
-        occ(17) = line18
-        MsgBox(occ(0) & occ(1) & occ(2) & occ(3) & occ(4) & occ(5) & occ(6) & occ(7) & occ(8) & occ(9) & occ(10) & occ(11) & occ(12) & occ(13) & occ(14) & occ(15) & occ(16) & occ(17), MsgBoxStyle.OkOnly, "Please Note:")
+        MsgBox(line1 & line2 & line3 & line4 & line5 & line6 & line7 & line8 & line9 & line10 & line11 & line12 & line13 & line14 & line15 & line16 & line17 & line18, MsgBoxStyle.OkOnly, "Please Note:")
         ' This returns focus to this borderless form once the modal note is closed.
         Me.Focus()
 
